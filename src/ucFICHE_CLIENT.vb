@@ -1,0 +1,412 @@
+''' <summary>
+''' Fiche du client nCode_Client et de ses contacts. sEtat holds "Consulter", "Nouveau" or
+''' "Modifier", and Etats sets the toolbar from it.
+''' </summary>
+Public Class ucFICHE_CLIENT
+
+    '** ATTRIBUTS **
+    Private _mComposant_Metier As IMetier
+    ''' <summary>
+    ''' Set only while a list editor or a contact card is shown.
+    ''' </summary>
+    Private oFExterne As FExterne
+    Private sEtat As String
+    Private sMessageErreur As String
+
+    Private WithEvents oucFICHE_TYPE_CLIENT As FreeGestionCommerciale.ucFICHE_TYPE_CLIENT
+    Private WithEvents oucFICHE_CATEGORIE_CLIENT As FreeGestionCommerciale.ucFICHE_CATEGORIE_CLIENT
+    Private WithEvents oucFICHE_CONTACT As FreeGestionCommerciale.ucFICHE_CONTACT
+    Public Event EtatmiseajourMainForm(ByVal statut As String)
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        'Nouveau
+        ajouter_ligne()
+
+        sEtat = "Nouveau"
+        Etats()
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        'Supprimer
+        Dim sMessage As String
+
+        Try
+            sMessage = String.Format("Désirez-vous supprimer le client {0} ?", Trim(Nom_clientTextBox.Text))
+
+            If MessageBox.Show(sMessage, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
+
+                RaiseEvent EtatmiseajourMainForm("Suppression ...")
+
+                Try
+                    Me.CLIENTBindingSource.RemoveCurrent()
+                    Me.CLIENTBindingSource.EndEdit()
+                    _mComposant_Metier.Sauver_client(Me.GESTION_COMMERCIALEDataSet)
+
+                    RaiseEvent EtatmiseajourMainForm("Client supprimé")
+                Catch ex As Exception
+                    Me.lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" & Environment.NewLine & ex.Message.ToString
+                    RaiseEvent EtatmiseajourMainForm("Echec suppression")
+                End Try
+
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub tsSauvegarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
+        'Sauvegarder
+        RaiseEvent EtatmiseajourMainForm("Sauvegarde ...")
+
+        If verifier_saisie() = True Then
+
+            Try
+                ' Validate pushes the value of the control being edited into the row before
+                ' EndEdit closes the edit.
+                Me.Validate()
+                Me.CLIENTBindingSource.EndEdit()
+                _mComposant_Metier.Sauver_client(Me.GESTION_COMMERCIALEDataSet)
+                nCode_Client = Me.CLIENTBindingSource.Current("code_client")
+
+                sEtat = "Consulter"
+                Etats()
+                Me.lblErreur.Text = ""
+                RaiseEvent EtatmiseajourMainForm("Client enregistré avec succés")
+            Catch ex As Exception
+                Me.lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" & Environment.NewLine & ex.Message.ToString
+                RaiseEvent EtatmiseajourMainForm("Echec enregistrement")
+            End Try
+        Else
+            Me.lblErreur.Text = sMessageErreur
+            RaiseEvent EtatmiseajourMainForm("Echec enregistrement")
+        End If
+
+    End Sub
+
+    Private Sub tsAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsAnnuler.Click
+
+        Try
+            'On rejette les modifications
+            If sEtat = "Modifier" Then
+                Me.CLIENTBindingSource.CancelEdit()
+                Me.CLIENTBindingSource.ResetCurrentItem()
+            End If
+            If sEtat = "Nouveau" Then
+                Me.CLIENTBindingSource.RemoveCurrent()
+            End If
+
+            Me.lblErreur.Text = ""
+
+        Catch ex As Exception
+
+        End Try
+
+        'Etat du form
+        sEtat = "Consulter"
+        Etats()
+
+    End Sub
+
+    Private Sub Type_clientComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Type_clientComboBox.DropDownClosed, Categorie_clientComboBox.DropDownClosed
+        sEtat = "Modifier"
+        Etats()
+    End Sub
+
+    Private Sub Nom_clientTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Nom_clientTextBox.KeyPress, Addresse_clientTextBox.KeyPress, Code_postal_clientTextBox.KeyPress, Ville_clientTextBox.KeyPress, Telephone_clientTextBox.KeyPress, Portable_clientTextBox.KeyPress, Fax_clientTextBox.KeyPress, Site_web_clientTextBox.KeyPress
+        ' A new client stays in Nouveau so that Annuler removes the added row.
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
+        Etats()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Try
+            'Ouverture Formulaire Externe
+            oFExterne = New FExterne
+            oucFICHE_TYPE_CLIENT = New ucFICHE_TYPE_CLIENT
+            'flag à False
+            brecharger_ucClient = False
+            oucFICHE_TYPE_CLIENT.Dock = DockStyle.Fill
+            oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_TYPE_CLIENT)
+            oFExterne.ShowDialog()
+
+            'Recharger
+            If brecharger_ucClient = True Then
+                recharger()
+            End If
+
+            oucFICHE_TYPE_CLIENT = Nothing
+            oFExterne = Nothing
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            'Ouverture Formulaire Externe
+            oFExterne = New FExterne
+            oucFICHE_CATEGORIE_CLIENT = New ucFICHE_CATEGORIE_CLIENT
+            'flag à False
+            brecharger_ucClient = False
+            oucFICHE_CATEGORIE_CLIENT.Dock = DockStyle.Fill
+            oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_CATEGORIE_CLIENT)
+            oFExterne.ShowDialog()
+
+            'Recharger
+            If brecharger_ucClient = True Then
+                recharger()
+            End If
+
+            oucFICHE_CATEGORIE_CLIENT = Nothing
+            oFExterne = Nothing
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub btnConsulterContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsulterContact.Click, btnModifierContact.Click, btnNouveauContact.Click
+        Try
+            'Client et contact sélectionnés
+            nCode_Client = Me.CLIENTBindingSource.Current("code_client")
+            If sender IsNot btnNouveauContact Then
+                ' With no contact selected Current is Nothing and the click ends here.
+                nCode_contact = Me.CONTACTBindingSource.Current("code_contact")
+            End If
+
+            'Ouverture Formulaire Externe
+            oFExterne = New FExterne
+            oucFICHE_CONTACT = New ucFICHE_CONTACT
+            'flag à False
+            brecharger_ucClient = False
+            oucFICHE_CONTACT.Dock = DockStyle.Fill
+            oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_CONTACT)
+            If sender Is btnConsulterContact Then oucFICHE_CONTACT.Consulter()
+            If sender Is btnModifierContact Then oucFICHE_CONTACT.modifier_contact()
+            If sender Is btnNouveauContact Then oucFICHE_CONTACT.nouveau_contact()
+            oFExterne.ShowDialog()
+
+            'Recharger
+            If brecharger_ucClient = True Then
+                recharger()
+            End If
+
+            oucFICHE_CONTACT = Nothing
+            oFExterne = Nothing
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '**
+    '* Consulter_Fiche_client()
+    '* Affiche le client nCode_Client
+    '**
+    Public Sub Consulter_Fiche_client()
+        RaiseEvent EtatmiseajourMainForm("Chargement ...")
+
+        Charger_dataset()
+        remplir_controls()
+        selectionner_ligne()
+
+        'Etat du form
+        sEtat = "Consulter"
+        Etats()
+
+        RaiseEvent EtatmiseajourMainForm("Prêt")
+    End Sub
+
+    '**
+    '* Modifier_Fiche_client()
+    '* Modifier le client nCode_Client
+    '**
+    Public Sub Modifier_Fiche_client()
+        RaiseEvent EtatmiseajourMainForm("Chargement ...")
+
+        Charger_dataset()
+        remplir_controls()
+        selectionner_ligne()
+
+        'Etat du form
+        sEtat = "Modifier"
+        Etats()
+
+        RaiseEvent EtatmiseajourMainForm("Prêt")
+    End Sub
+
+    '**
+    '* Nouveau_Fiche_client()
+    '* Saisir un nouveau client
+    '**
+    Public Sub Nouveau_Fiche_client()
+        RaiseEvent EtatmiseajourMainForm("Chargement ...")
+
+        Charger_dataset()
+        remplir_controls()
+        ajouter_ligne()
+
+        'Etat du form
+        sEtat = "Nouveau"
+        Etats()
+
+        RaiseEvent EtatmiseajourMainForm("Prêt")
+    End Sub
+
+    '**
+    '* recharger()
+    '* Recharge les données après une fenêtre externe et revient sur le client
+    '**
+    Public Sub recharger()
+        Charger_dataset()
+        remplir_controls()
+        selectionner_ligne()
+        'Flag à 'False' à nouveau
+        brecharger_ucClient = False
+    End Sub
+
+    '**
+    '* Charger_dataset()
+    '* Charge les clients, leurs contacts, les types et les catégories
+    '**
+    Public Sub Charger_dataset()
+
+        Try
+            If _mComposant_Metier Is Nothing Then
+                _mComposant_Metier = New Composant
+            End If
+
+            GESTION_COMMERCIALEDataSet = _mComposant_Metier.Charger_Fiche_Clients
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    '**
+    '* remplir_controls()
+    '* Lie les controls au dataset chargé
+    '**
+    Public Sub remplir_controls()
+
+        Try
+            'Listes des valeurs
+            Me.Type_clientComboBox.DataSource = Me.GESTION_COMMERCIALEDataSet.TYPE_CLIENT
+            Me.Type_clientComboBox.DisplayMember = "type_client"
+            Me.Categorie_clientComboBox.DataSource = Me.GESTION_COMMERCIALEDataSet.CATEGORIE_CLIENT
+            Me.Categorie_clientComboBox.DisplayMember = "categorie_client"
+
+            'Client et ses contacts par la relation CLIENTCONTACT
+            Me.CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
+            Me.CLIENTBindingSource.DataMember = "CLIENT"
+            Me.CONTACTBindingSource.DataSource = Me.CLIENTBindingSource
+            Me.CONTACTBindingSource.DataMember = "CLIENTCONTACT"
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '**
+    '* selectionner_ligne()
+    '* Placement sur le client nCode_Client
+    '**
+    Public Sub selectionner_ligne()
+        Dim nIndex As Integer
+
+        Try
+            nIndex = Me.CLIENTBindingSource.Find("code_client", nCode_Client)
+            If nIndex > -1 Then
+                Me.CLIENTBindingSource.Position = nIndex
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    '**
+    '* ajouter_ligne()
+    '* Ajouter un client dans le dataset
+    '**
+    Public Sub ajouter_ligne()
+        Try
+            Me.CLIENTBindingSource.AddNew()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    '**
+    '* verifier_saisie()
+    '* Contrôler les champs saisis
+    '* Sortie: True si les vérifs sont OK
+    '**
+    Public Function verifier_saisie()
+        Dim bValid As Boolean = True
+
+        sMessageErreur = ""
+        'Type client
+        If Type_clientComboBox.SelectedIndex = -1 Or Type_clientComboBox.Text = String.Empty Then
+            bValid = False
+            sMessageErreur = sMessageErreur & " - Type client obligatoire" & Environment.NewLine
+        End If
+
+        'Catégorie client
+        If Categorie_clientComboBox.SelectedIndex = -1 Or Categorie_clientComboBox.Text = String.Empty Then
+            bValid = False
+            sMessageErreur = sMessageErreur & " - Catégorie client obligatoire" & Environment.NewLine
+        End If
+
+        'Nom client
+        If Nom_clientTextBox.Text = String.Empty Then
+            bValid = False
+            sMessageErreur = sMessageErreur & " - Nom client obligatoire" & Environment.NewLine
+        End If
+
+        Return bValid
+    End Function
+
+    '**
+    '* Etats()
+    '* Changements des états du formulaire
+    '**
+    Public Sub Etats()
+        Dim bConsulter As Boolean
+
+        Select Case sEtat
+            Case "Consulter"
+                bConsulter = True
+            Case "Nouveau", "Modifier"
+                bConsulter = False
+            Case Else
+                Exit Sub
+        End Select
+
+        Me.BindingNavigatorMoveFirstItem.Enabled = bConsulter
+        Me.BindingNavigatorMovePreviousItem.Enabled = bConsulter
+        Me.BindingNavigatorMoveNextItem.Enabled = bConsulter
+        Me.BindingNavigatorMoveLastItem.Enabled = bConsulter
+        Me.BindingNavigatorPositionItem.Enabled = bConsulter
+
+        Me.ToolStripButton1.Enabled = bConsulter
+        Me.ToolStripButton2.Enabled = bConsulter
+        ' Contacts need a stored client.
+        Me.grpContacts.Enabled = bConsulter
+
+        Me.tsSauvegarder.Enabled = Not bConsulter
+        Me.tsAnnuler.Enabled = Not bConsulter
+    End Sub
+
+    Public Sub EtatmiseajourFExterne(ByVal statut As String) Handles oucFICHE_TYPE_CLIENT.EtatmiseajourFExterne, oucFICHE_CATEGORIE_CLIENT.EtatmiseajourFExterne, oucFICHE_CONTACT.EtatmiseajourFExterne
+        Try
+            Me.oFExterne.tsEtatExterne.Text = statut
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class
