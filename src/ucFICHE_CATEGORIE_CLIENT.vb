@@ -45,7 +45,7 @@ Public Class ucFICHE_CATEGORIE_CLIENT
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             ''Mode Insertion
-            Me.CATEGORIE_CLIENTBindingSource.AddNew()
+            Me.CATEGORIE_CLIENTBindingSource.Position = Me.CATEGORIE_CLIENTBindingSource.IndexOf(Me.CATEGORIE_CLIENTBindingSource.AddNew())
         Catch ex As Exception
         End Try
 
@@ -114,6 +114,7 @@ Public Class ucFICHE_CATEGORIE_CLIENT
             Try
 
                 ' EndEdit pushes the pending edit into the row so that the save sees it.
+                ecrire_saisie(Me)
                 CATEGORIE_CLIENTBindingSource.EndEdit()
                 ''ajout categorie
                 Me._mComposant_Metier.Sauver_categorie_client(Me.GESTION_COMMERCIALEDataSet)
@@ -192,6 +193,8 @@ Public Class ucFICHE_CATEGORIE_CLIENT
     Public Sub afficher()
         Try
             ''Affichage des données
+            ' Mono matches the designer's DataMember to the column of the same name: clear it.
+            Me.CATEGORIE_CLIENTBindingSource.DataMember = ""
             Me.CATEGORIE_CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.CATEGORIE_CLIENT
             Me.CATEGORIE_CLIENTDataGridView.Focus()
         Catch ex As Exception

@@ -100,7 +100,7 @@ Partial Class ucFICHE_CLIENT
         'Type_clientLabel
         '
         Type_clientLabel.AutoSize = True
-        Type_clientLabel.Location = New System.Drawing.Point(36, 68)
+        Type_clientLabel.Location = New System.Drawing.Point(36, 66)
         Type_clientLabel.Name = "Type_clientLabel"
         Type_clientLabel.TabIndex = 3
         Type_clientLabel.Text = "type client:"
@@ -108,7 +108,7 @@ Partial Class ucFICHE_CLIENT
         'Categorie_clientLabel
         '
         Categorie_clientLabel.AutoSize = True
-        Categorie_clientLabel.Location = New System.Drawing.Point(36, 94)
+        Categorie_clientLabel.Location = New System.Drawing.Point(36, 90)
         Categorie_clientLabel.Name = "Categorie_clientLabel"
         Categorie_clientLabel.TabIndex = 5
         Categorie_clientLabel.Text = "categorie client:"
@@ -116,7 +116,7 @@ Partial Class ucFICHE_CLIENT
         'Nom_clientLabel
         '
         Nom_clientLabel.AutoSize = True
-        Nom_clientLabel.Location = New System.Drawing.Point(36, 120)
+        Nom_clientLabel.Location = New System.Drawing.Point(36, 114)
         Nom_clientLabel.Name = "Nom_clientLabel"
         Nom_clientLabel.TabIndex = 7
         Nom_clientLabel.Text = "nom client:"
@@ -124,7 +124,7 @@ Partial Class ucFICHE_CLIENT
         'Addresse_clientLabel
         '
         Addresse_clientLabel.AutoSize = True
-        Addresse_clientLabel.Location = New System.Drawing.Point(36, 146)
+        Addresse_clientLabel.Location = New System.Drawing.Point(36, 138)
         Addresse_clientLabel.Name = "Addresse_clientLabel"
         Addresse_clientLabel.TabIndex = 9
         Addresse_clientLabel.Text = "addresse client:"
@@ -132,7 +132,7 @@ Partial Class ucFICHE_CLIENT
         'Code_postal_clientLabel
         '
         Code_postal_clientLabel.AutoSize = True
-        Code_postal_clientLabel.Location = New System.Drawing.Point(36, 172)
+        Code_postal_clientLabel.Location = New System.Drawing.Point(36, 162)
         Code_postal_clientLabel.Name = "Code_postal_clientLabel"
         Code_postal_clientLabel.TabIndex = 11
         Code_postal_clientLabel.Text = "code postal client:"
@@ -140,7 +140,7 @@ Partial Class ucFICHE_CLIENT
         'Ville_clientLabel
         '
         Ville_clientLabel.AutoSize = True
-        Ville_clientLabel.Location = New System.Drawing.Point(36, 198)
+        Ville_clientLabel.Location = New System.Drawing.Point(36, 186)
         Ville_clientLabel.Name = "Ville_clientLabel"
         Ville_clientLabel.TabIndex = 13
         Ville_clientLabel.Text = "ville client:"
@@ -148,7 +148,7 @@ Partial Class ucFICHE_CLIENT
         'Telephone_clientLabel
         '
         Telephone_clientLabel.AutoSize = True
-        Telephone_clientLabel.Location = New System.Drawing.Point(36, 224)
+        Telephone_clientLabel.Location = New System.Drawing.Point(36, 210)
         Telephone_clientLabel.Name = "Telephone_clientLabel"
         Telephone_clientLabel.TabIndex = 15
         Telephone_clientLabel.Text = "telephone client:"
@@ -156,7 +156,7 @@ Partial Class ucFICHE_CLIENT
         'Portable_clientLabel
         '
         Portable_clientLabel.AutoSize = True
-        Portable_clientLabel.Location = New System.Drawing.Point(36, 250)
+        Portable_clientLabel.Location = New System.Drawing.Point(36, 234)
         Portable_clientLabel.Name = "Portable_clientLabel"
         Portable_clientLabel.TabIndex = 17
         Portable_clientLabel.Text = "portable client:"
@@ -164,7 +164,7 @@ Partial Class ucFICHE_CLIENT
         'Fax_clientLabel
         '
         Fax_clientLabel.AutoSize = True
-        Fax_clientLabel.Location = New System.Drawing.Point(36, 276)
+        Fax_clientLabel.Location = New System.Drawing.Point(36, 258)
         Fax_clientLabel.Name = "Fax_clientLabel"
         Fax_clientLabel.TabIndex = 19
         Fax_clientLabel.Text = "fax client:"
@@ -172,7 +172,7 @@ Partial Class ucFICHE_CLIENT
         'Site_web_clientLabel
         '
         Site_web_clientLabel.AutoSize = True
-        Site_web_clientLabel.Location = New System.Drawing.Point(36, 302)
+        Site_web_clientLabel.Location = New System.Drawing.Point(36, 282)
         Site_web_clientLabel.Name = "Site_web_clientLabel"
         Site_web_clientLabel.TabIndex = 21
         Site_web_clientLabel.Text = "site web client:"
@@ -186,11 +186,6 @@ Partial Class ucFICHE_CLIENT
         '
         Me.CLIENTBindingSource.DataMember = "CLIENT"
         Me.CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
-        '
-        'CONTACTBindingSource
-        '
-        Me.CONTACTBindingSource.DataMember = "CLIENTCONTACT"
-        Me.CONTACTBindingSource.DataSource = Me.CLIENTBindingSource
         '
         'CLIENTBindingNavigator
         '
@@ -327,7 +322,7 @@ Partial Class ucFICHE_CLIENT
         Me.Type_clientComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "type_client", True))
         Me.Type_clientComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Type_clientComboBox.FormattingEnabled = True
-        Me.Type_clientComboBox.Location = New System.Drawing.Point(160, 65)
+        Me.Type_clientComboBox.Location = New System.Drawing.Point(160, 63)
         Me.Type_clientComboBox.Name = "Type_clientComboBox"
         Me.Type_clientComboBox.Size = New System.Drawing.Size(210, 21)
         Me.Type_clientComboBox.TabIndex = 4
@@ -337,7 +332,7 @@ Partial Class ucFICHE_CLIENT
         Me.Categorie_clientComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "categorie_client", True))
         Me.Categorie_clientComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Categorie_clientComboBox.FormattingEnabled = True
-        Me.Categorie_clientComboBox.Location = New System.Drawing.Point(160, 91)
+        Me.Categorie_clientComboBox.Location = New System.Drawing.Point(160, 87)
         Me.Categorie_clientComboBox.Name = "Categorie_clientComboBox"
         Me.Categorie_clientComboBox.Size = New System.Drawing.Size(210, 21)
         Me.Categorie_clientComboBox.TabIndex = 6
@@ -345,7 +340,7 @@ Partial Class ucFICHE_CLIENT
         'Nom_clientTextBox
         '
         Me.Nom_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "nom_client", True))
-        Me.Nom_clientTextBox.Location = New System.Drawing.Point(160, 117)
+        Me.Nom_clientTextBox.Location = New System.Drawing.Point(160, 111)
         Me.Nom_clientTextBox.Name = "Nom_clientTextBox"
         Me.Nom_clientTextBox.Size = New System.Drawing.Size(210, 21)
         Me.Nom_clientTextBox.TabIndex = 8
@@ -353,7 +348,7 @@ Partial Class ucFICHE_CLIENT
         'Addresse_clientTextBox
         '
         Me.Addresse_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "addresse_client", True))
-        Me.Addresse_clientTextBox.Location = New System.Drawing.Point(160, 143)
+        Me.Addresse_clientTextBox.Location = New System.Drawing.Point(160, 135)
         Me.Addresse_clientTextBox.Name = "Addresse_clientTextBox"
         Me.Addresse_clientTextBox.Size = New System.Drawing.Size(331, 21)
         Me.Addresse_clientTextBox.TabIndex = 10
@@ -361,7 +356,7 @@ Partial Class ucFICHE_CLIENT
         'Code_postal_clientTextBox
         '
         Me.Code_postal_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "code_postal_client", True))
-        Me.Code_postal_clientTextBox.Location = New System.Drawing.Point(160, 169)
+        Me.Code_postal_clientTextBox.Location = New System.Drawing.Point(160, 159)
         Me.Code_postal_clientTextBox.Name = "Code_postal_clientTextBox"
         Me.Code_postal_clientTextBox.Size = New System.Drawing.Size(210, 21)
         Me.Code_postal_clientTextBox.TabIndex = 12
@@ -369,7 +364,7 @@ Partial Class ucFICHE_CLIENT
         'Ville_clientTextBox
         '
         Me.Ville_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "ville_client", True))
-        Me.Ville_clientTextBox.Location = New System.Drawing.Point(160, 195)
+        Me.Ville_clientTextBox.Location = New System.Drawing.Point(160, 183)
         Me.Ville_clientTextBox.Name = "Ville_clientTextBox"
         Me.Ville_clientTextBox.Size = New System.Drawing.Size(210, 21)
         Me.Ville_clientTextBox.TabIndex = 14
@@ -377,7 +372,7 @@ Partial Class ucFICHE_CLIENT
         'Telephone_clientTextBox
         '
         Me.Telephone_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "telephone_client", True))
-        Me.Telephone_clientTextBox.Location = New System.Drawing.Point(160, 221)
+        Me.Telephone_clientTextBox.Location = New System.Drawing.Point(160, 207)
         Me.Telephone_clientTextBox.Name = "Telephone_clientTextBox"
         Me.Telephone_clientTextBox.Size = New System.Drawing.Size(210, 21)
         Me.Telephone_clientTextBox.TabIndex = 16
@@ -385,7 +380,7 @@ Partial Class ucFICHE_CLIENT
         'Portable_clientTextBox
         '
         Me.Portable_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "portable_client", True))
-        Me.Portable_clientTextBox.Location = New System.Drawing.Point(160, 247)
+        Me.Portable_clientTextBox.Location = New System.Drawing.Point(160, 231)
         Me.Portable_clientTextBox.Name = "Portable_clientTextBox"
         Me.Portable_clientTextBox.Size = New System.Drawing.Size(210, 21)
         Me.Portable_clientTextBox.TabIndex = 18
@@ -393,7 +388,7 @@ Partial Class ucFICHE_CLIENT
         'Fax_clientTextBox
         '
         Me.Fax_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "fax_client", True))
-        Me.Fax_clientTextBox.Location = New System.Drawing.Point(160, 273)
+        Me.Fax_clientTextBox.Location = New System.Drawing.Point(160, 255)
         Me.Fax_clientTextBox.Name = "Fax_clientTextBox"
         Me.Fax_clientTextBox.Size = New System.Drawing.Size(210, 21)
         Me.Fax_clientTextBox.TabIndex = 20
@@ -401,14 +396,14 @@ Partial Class ucFICHE_CLIENT
         'Site_web_clientTextBox
         '
         Me.Site_web_clientTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CLIENTBindingSource, "site_web_client", True))
-        Me.Site_web_clientTextBox.Location = New System.Drawing.Point(160, 299)
+        Me.Site_web_clientTextBox.Location = New System.Drawing.Point(160, 279)
         Me.Site_web_clientTextBox.Name = "Site_web_clientTextBox"
         Me.Site_web_clientTextBox.Size = New System.Drawing.Size(331, 21)
         Me.Site_web_clientTextBox.TabIndex = 22
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(376, 65)
+        Me.Button5.Location = New System.Drawing.Point(376, 63)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(25, 21)
         Me.Button5.TabIndex = 24
@@ -417,7 +412,7 @@ Partial Class ucFICHE_CLIENT
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(376, 91)
+        Me.Button1.Location = New System.Drawing.Point(376, 87)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(25, 21)
         Me.Button1.TabIndex = 25
@@ -426,15 +421,13 @@ Partial Class ucFICHE_CLIENT
         '
         'grpContacts
         '
-        Me.grpContacts.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.grpContacts.Controls.Add(Me.CONTACTDataGridView)
         Me.grpContacts.Controls.Add(Me.btnConsulterContact)
         Me.grpContacts.Controls.Add(Me.btnModifierContact)
         Me.grpContacts.Controls.Add(Me.btnNouveauContact)
-        Me.grpContacts.Location = New System.Drawing.Point(26, 334)
+        Me.grpContacts.Location = New System.Drawing.Point(26, 310)
         Me.grpContacts.Name = "grpContacts"
-        Me.grpContacts.Size = New System.Drawing.Size(547, 190)
+        Me.grpContacts.Size = New System.Drawing.Size(547, 165)
         Me.grpContacts.TabIndex = 26
         Me.grpContacts.TabStop = False
         Me.grpContacts.Text = "Contacts"
@@ -443,19 +436,16 @@ Partial Class ucFICHE_CLIENT
         '
         Me.CONTACTDataGridView.AllowUserToAddRows = False
         Me.CONTACTDataGridView.AllowUserToDeleteRows = False
-        Me.CONTACTDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CONTACTDataGridView.DataSource = Me.CONTACTBindingSource
         Me.CONTACTDataGridView.Location = New System.Drawing.Point(6, 19)
         Me.CONTACTDataGridView.Name = "CONTACTDataGridView"
         Me.CONTACTDataGridView.ReadOnly = True
         Me.CONTACTDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.CONTACTDataGridView.Size = New System.Drawing.Size(535, 132)
+        Me.CONTACTDataGridView.Size = New System.Drawing.Size(535, 107)
         Me.CONTACTDataGridView.TabIndex = 0
         '
         'btnConsulterContact
         '
-        Me.btnConsulterContact.Location = New System.Drawing.Point(6, 157)
+        Me.btnConsulterContact.Location = New System.Drawing.Point(6, 132)
         Me.btnConsulterContact.Name = "btnConsulterContact"
         Me.btnConsulterContact.Size = New System.Drawing.Size(100, 23)
         Me.btnConsulterContact.TabIndex = 1
@@ -464,7 +454,7 @@ Partial Class ucFICHE_CLIENT
         '
         'btnModifierContact
         '
-        Me.btnModifierContact.Location = New System.Drawing.Point(112, 157)
+        Me.btnModifierContact.Location = New System.Drawing.Point(112, 132)
         Me.btnModifierContact.Name = "btnModifierContact"
         Me.btnModifierContact.Size = New System.Drawing.Size(100, 23)
         Me.btnModifierContact.TabIndex = 2
@@ -473,7 +463,7 @@ Partial Class ucFICHE_CLIENT
         '
         'btnNouveauContact
         '
-        Me.btnNouveauContact.Location = New System.Drawing.Point(218, 157)
+        Me.btnNouveauContact.Location = New System.Drawing.Point(218, 132)
         Me.btnNouveauContact.Name = "btnNouveauContact"
         Me.btnNouveauContact.Size = New System.Drawing.Size(100, 23)
         Me.btnNouveauContact.TabIndex = 3
@@ -482,12 +472,10 @@ Partial Class ucFICHE_CLIENT
         '
         'lblErreur
         '
-        Me.lblErreur.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblErreur.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblErreur.Location = New System.Drawing.Point(26, 529)
+        Me.lblErreur.Location = New System.Drawing.Point(420, 39)
         Me.lblErreur.Name = "lblErreur"
-        Me.lblErreur.Size = New System.Drawing.Size(547, 65)
+        Me.lblErreur.Size = New System.Drawing.Size(300, 90)
         Me.lblErreur.TabIndex = 27
         '
         'ucFICHE_CLIENT

@@ -61,12 +61,17 @@ Public Class ucFICHE_CLIENT
         If verifier_saisie() = True Then
 
             Try
-                ' Validate pushes the value of the control being edited into the row before
-                ' EndEdit closes the edit.
-                Me.Validate()
+                ecrire_saisie(Me)
                 Me.CLIENTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_client(Me.GESTION_COMMERCIALEDataSet)
+
+                ' The database numbers a new client: reload and go to the highest code.
                 nCode_Client = Me.CLIENTBindingSource.Current("code_client")
+                recharger()
+                If sEtat = "Nouveau" Then
+                    nCode_Client = Me.GESTION_COMMERCIALEDataSet.CLIENT.Compute("MAX(code_client)", "")
+                    selectionner_ligne()
+                End If
 
                 sEtat = "Consulter"
                 Etats()
@@ -303,6 +308,7 @@ Public Class ucFICHE_CLIENT
             Me.CLIENTBindingSource.DataMember = "CLIENT"
             Me.CONTACTBindingSource.DataSource = Me.CLIENTBindingSource
             Me.CONTACTBindingSource.DataMember = "CLIENTCONTACT"
+            Me.CONTACTDataGridView.DataSource = Me.CONTACTBindingSource
 
         Catch ex As Exception
 
@@ -334,7 +340,8 @@ Public Class ucFICHE_CLIENT
     '**
     Public Sub ajouter_ligne()
         Try
-            Me.CLIENTBindingSource.AddNew()
+            ' Mono's currency manager leaves the position on the current row: move it to the new one.
+            Me.CLIENTBindingSource.Position = Me.CLIENTBindingSource.IndexOf(Me.CLIENTBindingSource.AddNew())
         Catch ex As Exception
 
         End Try

@@ -86,6 +86,7 @@ Public Class ucFICHE_CONTACT
             Try
                 ' EndEdit pushes the pending control values into the row before saving; without it
                 ' the last field edited would not reach the dataset.
+                ecrire_saisie(Me)
                 Me.CONTACTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_contact(Me.GESTION_COMMERCIALEDataSet)
 
@@ -354,12 +355,13 @@ Public Class ucFICHE_CONTACT
         Try
             'Codes
             Me.CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.CLIENT
-            ' The filter is built by concatenation, e.g. a code of 42 gives "code_client =42".
-            Me.CLIENTBindingSource.Filter = "code_client =" & nCode_Client
             ' Binding through the CLIENTCONTACT relation shows only the contact rows of the
-            ' current filtered client, so CLIENTBindingSource must be set and filtered first.
+            ' current filtered client. Mono drops the filter when CONTACTBindingSource is bound
+            ' to CLIENTBindingSource, so the filter is set after.
             Me.CONTACTBindingSource.DataSource = CLIENTBindingSource
             Me.CONTACTBindingSource.DataMember = "CLIENTCONTACT"
+            ' The filter is built by concatenation, e.g. a code of 42 gives "code_client =42".
+            Me.CLIENTBindingSource.Filter = "code_client =" & nCode_Client
 
 
             'Listes des valeurs
@@ -418,7 +420,7 @@ Public Class ucFICHE_CONTACT
 
         Try
             'Ajout d'un enregistrement
-            Me.CONTACTBindingSource.AddNew()
+            Me.CONTACTBindingSource.Position = Me.CONTACTBindingSource.IndexOf(Me.CONTACTBindingSource.AddNew())
 
             'Vider les comboBox
             Type_contactComboBox.SelectedIndex = -1

@@ -23,7 +23,7 @@ Public Class ucFICHE_FONCTION_CONTACT
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            FONCTION_CONTACTBindingSource.AddNew()
+            Me.FONCTION_CONTACTBindingSource.Position = Me.FONCTION_CONTACTBindingSource.IndexOf(Me.FONCTION_CONTACTBindingSource.AddNew())
         Catch ex As Exception
 
         End Try
@@ -64,6 +64,7 @@ Public Class ucFICHE_FONCTION_CONTACT
             Try
                 ' Commits the pending edit into the DataTable; without it the current row's
                 ' changes would not reach the save.
+                ecrire_saisie(Me)
                 FONCTION_CONTACTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_fonction_contact(GESTION_COMMERCIALEDataSet)
                 brecharger_ucContact = True
@@ -115,6 +116,8 @@ Public Class ucFICHE_FONCTION_CONTACT
     End Sub
     Public Sub afficher()
         Try
+            ' Mono matches the designer's DataMember to the column of the same name: clear it.
+            Me.FONCTION_CONTACTBindingSource.DataMember = ""
             FONCTION_CONTACTBindingSource.DataSource = GESTION_COMMERCIALEDataSet.FONCTION_CONTACT
             FONCTION_CONTACTDataGridView.Focus()
         Catch ex As Exception

@@ -29,7 +29,7 @@ Public Class ucFICHE_GENRE_CONTACT
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
 
-            Me.GENRE_CONTACTBindingSource.AddNew()
+            Me.GENRE_CONTACTBindingSource.Position = Me.GENRE_CONTACTBindingSource.IndexOf(Me.GENRE_CONTACTBindingSource.AddNew())
 
         Catch ex As Exception
         End Try
@@ -88,6 +88,7 @@ Public Class ucFICHE_GENRE_CONTACT
 
             Try
 
+                ecrire_saisie(Me)
                 Me.GENRE_CONTACTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_genre_contact(Me.GESTION_COMMERCIALEDataSet)
                 brecharger_ucContact = True
@@ -155,6 +156,8 @@ Public Class ucFICHE_GENRE_CONTACT
 
             ' Rebinding is required after charger. Calling afficher first would show the
             ' designer's empty table.
+            ' Mono matches the designer's DataMember to the column of the same name: clear it.
+            Me.GENRE_CONTACTBindingSource.DataMember = ""
             Me.GENRE_CONTACTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.GENRE_CONTACT
             Me.GENRE_CONTACTDataGridView.Focus()
         Catch ex As Exception

@@ -22,7 +22,7 @@ Public Class ucFICHE_TYPE_CLIENT
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             ' If AddNew fails the error is ignored, but the screen still enters Nouveau.
-            TYPE_CLIENTBindingSource.AddNew()
+            Me.TYPE_CLIENTBindingSource.Position = Me.TYPE_CLIENTBindingSource.IndexOf(Me.TYPE_CLIENTBindingSource.AddNew())
         Catch ex As Exception
 
         End Try
@@ -66,6 +66,7 @@ Public Class ucFICHE_TYPE_CLIENT
         ' Only an empty box is refused; a value of spaces still gets saved.
         If Type_clientTextBox.Text <> String.Empty Then
             Try
+                ecrire_saisie(Me)
                 Me.TYPE_CLIENTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_type_client(Me.GESTION_COMMERCIALEDataSet)
                 brecharger_ucClient = True
@@ -133,6 +134,8 @@ Public Class ucFICHE_TYPE_CLIENT
         Try
             ' Charger replaces the designer's DataSet, so the binding must be pointed at the new
             ' table here; call this only after charger.
+            ' Mono matches the designer's DataMember to the column of the same name: clear it.
+            Me.TYPE_CLIENTBindingSource.DataMember = ""
             Me.TYPE_CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.TYPE_CLIENT
             Me.TYPE_CLIENTDataGridView.Focus()
         Catch ex As Exception

@@ -21,7 +21,7 @@ Public Class ucFICHE_TYPE_CONTACT
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            Me.TYPE_CONTACTBindingSource.AddNew()
+            Me.TYPE_CONTACTBindingSource.Position = Me.TYPE_CONTACTBindingSource.IndexOf(Me.TYPE_CONTACTBindingSource.AddNew())
 
 
         Catch ex As Exception
@@ -67,6 +67,7 @@ Public Class ucFICHE_TYPE_CONTACT
             Try
                 ' EndEdit must come before the save, or the text typed in the bound text box is
                 ' not yet in the DataTable.
+                ecrire_saisie(Me)
                 Me.TYPE_CONTACTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_type_contact(Me.GESTION_COMMERCIALEDataSet)
                 variables_generales.brecharger_ucContact = True
@@ -126,6 +127,8 @@ Public Class ucFICHE_TYPE_CONTACT
 
             ' Without this rebinding, the grid and the text box stay bound to the empty designer
             ' dataset.
+            ' Mono matches the designer's DataMember to the column of the same name: clear it.
+            Me.TYPE_CONTACTBindingSource.DataMember = ""
             TYPE_CONTACTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.TYPE_CONTACT
             TYPE_CONTACTDataGridView.Focus()
         Catch ex As Exception

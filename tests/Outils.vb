@@ -1,7 +1,42 @@
+Imports Mono.Data.Sqlite
+
 ''' <summary>
-''' Aide aux tests : répond à une boîte modale dès qu'elle s'ouvre.
+''' Aides aux tests : bases neuves tirées du schéma livré, réponses aux boîtes modales.
 ''' </summary>
 Public Module Outils
+
+    ''' <summary>
+    ''' Crée un fichier SQLite neuf à partir de GESTION_COMMERCIALE.sql et retourne son chemin.
+    ''' </summary>
+    Public Function NouvelleBase(ByVal sExtension As String) As String
+        Dim sChemin As String = IO.Path.Combine(IO.Path.GetTempPath(), "gc_" & Guid.NewGuid.ToString("N") & sExtension)
+        Dim sSchema As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GESTION_COMMERCIALE.sql"))
+        Using oConnexion As New SqliteConnection("Data Source=" & sChemin)
+            oConnexion.Open()
+            Using oCommande As New SqliteCommand(sSchema, oConnexion)
+                oCommande.ExecuteNonQuery()
+            End Using
+        End Using
+        Return sChemin
+    End Function
+
+    ''' <summary>
+    ''' Choisit une base Access neuve comme source de données, comme le fait FConnexion.
+    ''' </summary>
+    Public Function NouvelleBaseAccess() As String
+        Dim sChemin As String = NouvelleBase(".mdb")
+        FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = "ACCESS"
+        FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sChemin
+        Return sChemin
+    End Function
+
+    ''' <summary>
+    ''' Saisie d'un champ lié, puis sortie du champ : la valeur passe dans la ligne.
+    ''' </summary>
+    Public Sub Saisir(ByVal oControle As Control, ByVal sTexte As String)
+        oControle.Text = sTexte
+        oControle.DataBindings("Text").WriteValue()
+    End Sub
 
     ''' <summary>
     ''' Un timer de la boucle de messages cherche la fenêtre T ouverte par ShowDialog et lui

@@ -1,0 +1,135 @@
+Imports FreeGestionCommerciale
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Fiche client dans MainForm, sur une base Access neuve.
+''' </summary>
+<Collection("Fenetres")>
+Public Class FicheClientTests
+    Implements IDisposable
+
+    Private ReadOnly sBase As String
+    Private ReadOnly oMainForm As MainForm
+
+    Public Sub New()
+        sBase = NouvelleBaseAccess()
+        Executer("INSERT INTO TYPE_CLIENT VALUES ('Facturation'); INSERT INTO TYPE_CLIENT VALUES ('Livraison');" &
+                 "INSERT INTO CATEGORIE_CLIENT VALUES ('Entreprise'); INSERT INTO CATEGORIE_CLIENT VALUES ('Particulier');" &
+                 "INSERT INTO CLIENT (nom_client, type_client, categorie_client, ville_client) VALUES ('Dupont', 'Facturation', 'Entreprise', 'Paris');" &
+                 "INSERT INTO CLIENT (nom_client, type_client, categorie_client, ville_client) VALUES ('Martin', 'Livraison', 'Particulier', 'Lyon');")
+        oMainForm = FreeGestionCommerciale.My.MyProject.Forms.MainForm
+        oMainForm.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        oMainForm.Close()
+        Application.DoEvents()
+    End Sub
+
+    Private Function Executer(ByVal sSql As String) As Object
+        Using oConnexion As New SqliteConnection("Data Source=" & sBase)
+            oConnexion.Open()
+            Using oCommande As New SqliteCommand(sSql, oConnexion)
+                Return oCommande.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private ReadOnly Property Fiche As ucFICHE_CLIENT
+        Get
+            Return oMainForm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_CLIENT).Single
+        End Get
+    End Property
+
+    Private ReadOnly Property Liste As ucLISTE_CLIENT
+        Get
+            Return oMainForm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucLISTE_CLIENT).Single
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub Fiche_ouverte_sur_le_client_choisi_dans_la_liste()
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
+        Liste.btnLister.PerformClick()
+        Assert.True(Fiche.Visible)
+        Assert.Equal("Martin", Fiche.Nom_clientTextBox.Text)
+        Assert.Equal("Livraison", Fiche.Type_clientComboBox.Text)
+
+        Fiche.BindingNavigatorMovePreviousItem.PerformClick()
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Assert.Equal("Dupont", CType(Liste.CLIENTBindingSource.Current, DataRowView)("nom_client"))
+    End Sub
+
+    <Fact>
+    Public Sub Nouveau_client_enregistre()
+        oMainForm.NouveauClientToolStripMenuItem1.PerformClick()
+        Saisir(Fiche.Nom_clientTextBox, "Bernard")
+        Saisir(Fiche.Ville_clientTextBox, "Nantes")
+        Saisir(Fiche.Type_clientComboBox, "Livraison")
+        Fiche.tsSauvegarder.PerformClick()
+        Assert.Equal("Nantes", Executer("SELECT ville_client FROM CLIENT WHERE nom_client = 'Bernard'"))
+        Assert.Equal("Livraison", Executer("SELECT type_client FROM CLIENT WHERE nom_client = 'Bernard'"))
+        Assert.Equal("3", Fiche.Code_clientLabel1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Modification_enregistree()
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(0).Cells(0)
+        Liste.Button2.PerformClick()
+        Assert.False(Fiche.ToolStripButton1.Enabled)
+        Saisir(Fiche.Ville_clientTextBox, "Marseille")
+        Fiche.tsSauvegarder.PerformClick()
+        Assert.Equal("Marseille", Executer("SELECT ville_client FROM CLIENT WHERE code_client = 1"))
+        Assert.True(Fiche.ToolStripButton1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Nom_obligatoire()
+        oMainForm.NouveauClientToolStripMenuItem1.PerformClick()
+        Saisir(Fiche.Ville_clientTextBox, "Nantes")
+        Fiche.tsSauvegarder.PerformClick()
+        Assert.Equal(" - Nom client obligatoire" & Environment.NewLine, Fiche.lblErreur.Text)
+        Assert.Equal(2L, Executer("SELECT count(*) FROM CLIENT"))
+        Fiche.tsAnnuler.PerformClick()
+        Assert.Equal(2, Fiche.CLIENTBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Contact_ajoute_depuis_la_fiche()
+        Executer("INSERT INTO TYPE_CONTACT VALUES ('Commercial'); INSERT INTO GENRE_CONTACT VALUES ('Madame'); INSERT INTO FONCTION_CONTACT VALUES ('Directrice');")
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
+        Liste.btnLister.PerformClick()
+        Outils.Repondre(Of FExterne)(Sub(frm)
+                                         Dim oContact = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_CONTACT).Single
+                                         Saisir(oContact.Type_contactComboBox, "Commercial")
+                                         Saisir(oContact.Genre_contactComboBox, "Madame")
+                                         Saisir(oContact.Fonction_contactComboBox, "Directrice")
+                                         Saisir(oContact.Nom_contactTextBox, "Durand")
+                                         oContact.tsSauvegarder.PerformClick()
+                                         frm.Close()
+                                     End Sub)
+        Fiche.btnNouveauContact.PerformClick()
+        Assert.Equal(2L, Executer("SELECT code_client FROM CONTACT WHERE nom_contact = 'Durand'"))
+        Assert.Equal(1, Fiche.CONTACTBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Type_client_ajoute_depuis_la_fiche()
+        oMainForm.ConsulterLesFichesClientsToolStripMenuItem.PerformClick()
+        Outils.Repondre(Of FExterne)(Sub(frm)
+                                         Dim oType = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_TYPE_CLIENT).Single
+                                         oType.ToolStripButton1.PerformClick()
+                                         Saisir(oType.Type_clientTextBox, "Export")
+                                         oType.tsSauvegarder.PerformClick()
+                                         frm.Close()
+                                     End Sub)
+        Fiche.Button5.PerformClick()
+        Assert.Equal(3, Fiche.GESTION_COMMERCIALEDataSet.TYPE_CLIENT.Count)
+        Assert.Equal(1L, Executer("SELECT count(*) FROM TYPE_CLIENT WHERE type_client = 'Export'"))
+    End Sub
+
+End Class
