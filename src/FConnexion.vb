@@ -160,7 +160,7 @@ Public Class FConnexion
                     End If
                 Else
                     If txtServer_SQL_Fichier.Text <> String.Empty And TxtCheminSQL_Fichier.Text <> String.Empty Then
-                        cnSQL.ConnectionString = "Data Source=" + txtServer_SQL_Fichier.Text + ";AttachDbFilename=" + TxtCheminSQL_Fichier.Text + ";Integrated Security=False;User Id=" + txtNom_utilisateurSQL_Fichier.Text + ";Password=" + txtMot_passeSQL_Fichier.Text + ";Connect Timeout=30;User Instance=True"
+                        cnSQL.ConnectionString = "Data Source=" + txtServer_SQL_Fichier.Text + ";AttachDbFilename=" + TxtCheminSQL_Fichier.Text + ";Integrated Security=False;User Id=" + txtNom_utilisateurSQL_Fichier.Text + ";Password=" + txtMot_passeSQL_Fichier.Text + ";Connect Timeout=30;User Instance=True;Persist Security Info=True"
                     Else
                         MessageBox.Show("veuillez renseigner les champs Serveur et chemin vers le fichier de base de données (.mdf)", "Attention", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
@@ -197,7 +197,7 @@ Public Class FConnexion
                     End If
                 Else
                     If txtServeurSQL_SERVEUR.Text <> String.Empty And txtBaseSQL_SERVEUR.Text <> String.Empty Then
-                        cnSQL.ConnectionString = "Data Source=" + txtServeurSQL_SERVEUR.Text + ";Initial Catalog=" + txtBaseSQL_SERVEUR.Text + ";Integrated Security=False;User Id=" + txtNom_SQLSERVEUR.Text + ";Password=" + TxtMotpasse_SQLSERVEUR.Text
+                        cnSQL.ConnectionString = "Data Source=" + txtServeurSQL_SERVEUR.Text + ";Initial Catalog=" + txtBaseSQL_SERVEUR.Text + ";Integrated Security=False;User Id=" + txtNom_SQLSERVEUR.Text + ";Password=" + TxtMotpasse_SQLSERVEUR.Text + ";Persist Security Info=True"
                     Else
                         MessageBox.Show("veuillez renseigner les champs Serveur et  base de données", "Attention", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub

@@ -193,9 +193,9 @@ Public Class ucFICHE_CATEGORIE_CLIENT
     Public Sub afficher()
         Try
             ''Affichage des données
-            ' Mono matches the designer's DataMember to the column of the same name: clear it.
-            Me.CATEGORIE_CLIENTBindingSource.DataMember = ""
-            Me.CATEGORIE_CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.CATEGORIE_CLIENT
+            ' Mono takes the designer's DataMember for the column of the same name in the table:
+            ' the source is the dataset, as in the designer.
+            Me.CATEGORIE_CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
             Me.CATEGORIE_CLIENTDataGridView.Focus()
         Catch ex As Exception
         End Try

@@ -62,19 +62,21 @@ Public Class ucFICHE_CLIENT
 
             Try
                 ecrire_saisie(Me)
+                ' The lists are written as shown: Mono shows their first value for one they lack.
+                Me.Type_clientComboBox.DataBindings("Text").WriteValue()
+                Me.Categorie_clientComboBox.DataBindings("Text").WriteValue()
                 Me.CLIENTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_client(Me.GESTION_COMMERCIALEDataSet)
 
                 ' The database numbers a new client: reload and go to the highest code.
+                Dim bNouveau As Boolean = (sEtat = "Nouveau")
                 nCode_Client = Me.CLIENTBindingSource.Current("code_client")
                 recharger()
-                If sEtat = "Nouveau" Then
+                If bNouveau Then
                     nCode_Client = Me.GESTION_COMMERCIALEDataSet.CLIENT.Compute("MAX(code_client)", "")
                     selectionner_ligne()
                 End If
 
-                sEtat = "Consulter"
-                Etats()
                 Me.lblErreur.Text = ""
                 RaiseEvent EtatmiseajourMainForm("Client enregistré avec succés")
             Catch ex As Exception
@@ -261,7 +263,7 @@ Public Class ucFICHE_CLIENT
 
     '**
     '* recharger()
-    '* Recharge les données après une fenêtre externe et revient sur le client
+    '* Recharge les données et revient sur le client nCode_Client
     '**
     Public Sub recharger()
         Charger_dataset()
@@ -269,6 +271,9 @@ Public Class ucFICHE_CLIENT
         selectionner_ligne()
         'Flag à 'False' à nouveau
         brecharger_ucClient = False
+        ' The reload drops any pending entry.
+        sEtat = "Consulter"
+        Etats()
     End Sub
 
     '**

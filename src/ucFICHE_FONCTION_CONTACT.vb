@@ -116,9 +116,9 @@ Public Class ucFICHE_FONCTION_CONTACT
     End Sub
     Public Sub afficher()
         Try
-            ' Mono matches the designer's DataMember to the column of the same name: clear it.
-            Me.FONCTION_CONTACTBindingSource.DataMember = ""
-            FONCTION_CONTACTBindingSource.DataSource = GESTION_COMMERCIALEDataSet.FONCTION_CONTACT
+            ' Mono takes the designer's DataMember for the column of the same name in the table:
+            ' the source is the dataset, as in the designer.
+            FONCTION_CONTACTBindingSource.DataSource = GESTION_COMMERCIALEDataSet
             FONCTION_CONTACTDataGridView.Focus()
         Catch ex As Exception
 

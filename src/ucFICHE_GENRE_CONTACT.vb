@@ -156,9 +156,9 @@ Public Class ucFICHE_GENRE_CONTACT
 
             ' Rebinding is required after charger. Calling afficher first would show the
             ' designer's empty table.
-            ' Mono matches the designer's DataMember to the column of the same name: clear it.
-            Me.GENRE_CONTACTBindingSource.DataMember = ""
-            Me.GENRE_CONTACTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.GENRE_CONTACT
+            ' Mono takes the designer's DataMember for the column of the same name in the table:
+            ' the source is the dataset, as in the designer.
+            Me.GENRE_CONTACTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
             Me.GENRE_CONTACTDataGridView.Focus()
         Catch ex As Exception
 

@@ -215,6 +215,7 @@ Partial Class ucFICHE_TYPE_CLIENT
         '
         Me.TYPE_CLIENTDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.TYPE_CLIENTDataGridView.AllowUserToAddRows = False
         Me.TYPE_CLIENTDataGridView.AutoGenerateColumns = False
         Me.TYPE_CLIENTDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1})
         Me.TYPE_CLIENTDataGridView.DataSource = Me.TYPE_CLIENTBindingSource

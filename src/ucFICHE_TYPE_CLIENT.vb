@@ -134,9 +134,9 @@ Public Class ucFICHE_TYPE_CLIENT
         Try
             ' Charger replaces the designer's DataSet, so the binding must be pointed at the new
             ' table here; call this only after charger.
-            ' Mono matches the designer's DataMember to the column of the same name: clear it.
-            Me.TYPE_CLIENTBindingSource.DataMember = ""
-            Me.TYPE_CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.TYPE_CLIENT
+            ' Mono takes the designer's DataMember for the column of the same name in the table:
+            ' the source is the dataset, as in the designer.
+            Me.TYPE_CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
             Me.TYPE_CLIENTDataGridView.Focus()
         Catch ex As Exception
 

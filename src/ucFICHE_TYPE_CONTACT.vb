@@ -127,9 +127,9 @@ Public Class ucFICHE_TYPE_CONTACT
 
             ' Without this rebinding, the grid and the text box stay bound to the empty designer
             ' dataset.
-            ' Mono matches the designer's DataMember to the column of the same name: clear it.
-            Me.TYPE_CONTACTBindingSource.DataMember = ""
-            TYPE_CONTACTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.TYPE_CONTACT
+            ' Mono takes the designer's DataMember for the column of the same name in the table:
+            ' the source is the dataset, as in the designer.
+            TYPE_CONTACTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
             TYPE_CONTACTDataGridView.Focus()
         Catch ex As Exception
 

@@ -118,6 +118,26 @@ Public Class FicheClientTests
     End Sub
 
     <Fact>
+    Public Sub Genre_ajoute_depuis_la_fiche_contact()
+        oMainForm.ConsulterLesFichesClientsToolStripMenuItem.PerformClick()
+        Outils.Repondre(Of FExterne)(Sub(frm)
+                                         Dim oContact = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_CONTACT).Single
+                                         Outils.Repondre(Of FExterne)(Sub(frmGenre)
+                                                                          Dim oGenre = frmGenre.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_GENRE_CONTACT).Single
+                                                                          oGenre.ToolStripButton1.PerformClick()
+                                                                          Saisir(oGenre.Genre_contactTextBox, "Madame")
+                                                                          oGenre.tsSauvegarder.PerformClick()
+                                                                          frmGenre.Close()
+                                                                      End Sub, Function(f) f IsNot frm)
+                                         oContact.Button1.PerformClick()
+                                         Assert.Equal(1, oContact.Genre_contactComboBox.Items.Count)
+                                         frm.Close()
+                                     End Sub)
+        Fiche.btnNouveauContact.PerformClick()
+        Assert.Equal("Madame", Executer("SELECT genre_contact FROM GENRE_CONTACT"))
+    End Sub
+
+    <Fact>
     Public Sub Type_client_ajoute_depuis_la_fiche()
         oMainForm.ConsulterLesFichesClientsToolStripMenuItem.PerformClick()
         Outils.Repondre(Of FExterne)(Sub(frm)

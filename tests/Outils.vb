@@ -42,12 +42,12 @@ Public Module Outils
     ''' Un timer de la boucle de messages cherche la fenêtre T ouverte par ShowDialog et lui
     ''' applique l'action.
     ''' </summary>
-    Public Sub Repondre(Of T As Form)(ByVal action As Action(Of T))
+    Public Sub Repondre(Of T As Form)(ByVal action As Action(Of T), Optional ByVal condition As Func(Of T, Boolean) = Nothing)
         Dim oTimer As New Timer
         oTimer.Interval = 50
         AddHandler oTimer.Tick, Sub()
                                     For Each frm As Form In Application.OpenForms
-                                        If TypeOf frm Is T AndAlso frm.Visible Then
+                                        If TypeOf frm Is T AndAlso frm.Visible AndAlso (condition Is Nothing OrElse condition(CType(frm, T))) Then
                                             oTimer.Stop()
                                             action(CType(frm, T))
                                             Exit For

@@ -18,12 +18,13 @@ Public Class RapportTests
         oDonnees.CLIENT(1).nom_client = "Martin"
         oComposant.Sauver_client(oDonnees)
 
-        Dim oListe As New ucLISTE_CLIENT
-        oListe.consulter_liste_clients()
         Dim sFichier As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".xls")
-        ' Le message de fin de rapport est une boîte modale : elle est fermée dès qu'elle s'ouvre.
-        Outils.Repondre(Of Form)(Sub(frm) frm.Close())
-        oListe.sauver_rapport(sFichier)
+        Using oListe As New ucLISTE_CLIENT
+            oListe.consulter_liste_clients()
+            ' Le message de fin de rapport est une boîte modale : elle est fermée dès qu'elle s'ouvre.
+            Outils.Repondre(Of Form)(Sub(frm) frm.Close())
+            oListe.sauver_rapport(sFichier)
+        End Using
 
         Dim sLignes As String() = IO.File.ReadAllLines(sFichier)
         Assert.Equal(3, sLignes.Length)
