@@ -35,7 +35,25 @@ Public Class ServeurSql
         Return sChemin
     End Function
 
+    ''' <summary>
+    ''' Démarre le royaume Kerberos de stubs/kerberos pour ce serveur et prend son environnement.
+    ''' </summary>
+    Public Sub DemarrerRoyaume()
+        Dim oDemarrage As New ProcessStartInfo("bash", String.Format("""{0}"" ""{1}"" ""{2}""", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "royaume.sh"), IO.Path.Combine(Dossier, "royaume"), Dossier))
+        oDemarrage.UseShellExecute = False
+        oDemarrage.RedirectStandardOutput = True
+        Using oScript As Process = Process.Start(oDemarrage)
+            For Each sLigne As String In oScript.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                Dim sAffectation As String = sLigne.Substring("export ".Length)
+                Environment.SetEnvironmentVariable(sAffectation.Split("="c)(0), sAffectation.Split("="c)(1).Trim("'"c))
+            Next
+            oScript.WaitForExit()
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        Dim sKdc As String = IO.Path.Combine(Dossier, "royaume", "kdc.pid")
+        If IO.File.Exists(sKdc) Then Process.GetProcessById(CInt(IO.File.ReadAllText(sKdc).Trim())).Kill()
         oProcessus.Kill()
         oProcessus.WaitForExit()
     End Sub

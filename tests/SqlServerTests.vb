@@ -102,6 +102,16 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub Connexion_Windows_par_Kerberos()
+        oServeur.DemarrerRoyaume()
+        Dim sNom As String = "GC" & Guid.NewGuid.ToString("N")
+        oServeur.NouvelleBase(sNom)
+        FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = "SQL"
+        FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Data Source=.\SQLEXPRESS;Initial Catalog=" & sNom & ";Integrated Security=True;"
+        Assert.Equal(0, New Composant().Charger_Liste_Clients.CLIENT.Count)
+    End Sub
+
+    <Fact>
     Public Sub Base_inconnue_refusee()
         FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = "SQL"
         FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Data Source=.\SQLEXPRESS;Initial Catalog=Absente;Integrated Security=False;User Id=sa;Password=secret"
