@@ -33,4 +33,23 @@ Public Class MainFormTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Site_de_l_editeur_ouvert_par_le_navigateur()
+        Dim sJournal As String = IO.Path.GetTempFileName()
+        Dim sNavigateur As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "navigateur"))
+        Environment.SetEnvironmentVariable("PATH", sNavigateur & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("IEXPLORE_LOG", sJournal)
+        Dim oMainForm As MainForm = FreeGestionCommerciale.My.MyProject.Forms.MainForm
+        Try
+            oMainForm.VisiterLeSiteDeLéditeurToolStripMenuItem.PerformClick()
+            For i As Integer = 1 To 50
+                If IO.File.ReadAllText(sJournal) <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal("http://editeur.example/", IO.File.ReadAllText(sJournal).Trim())
+        Finally
+            oMainForm.Close()
+        End Try
+    End Sub
+
 End Class
