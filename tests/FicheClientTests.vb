@@ -87,6 +87,16 @@ Public Class FicheClientTests
     End Sub
 
     <Fact>
+    Public Sub Suppression_confirmee()
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
+        Liste.btnLister.PerformClick()
+        Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+        Fiche.ToolStripButton2.PerformClick()
+        Assert.Equal("Dupont", Executer("SELECT group_concat(nom_client) FROM CLIENT"))
+    End Sub
+
+    <Fact>
     Public Sub Nom_obligatoire()
         oMainForm.NouveauClientToolStripMenuItem1.PerformClick()
         Saisir(Fiche.Ville_clientTextBox, "Nantes")

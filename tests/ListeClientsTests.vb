@@ -25,7 +25,7 @@ Public Class ListeClientsTests
             Assert.Equal(2, oListe.CLIENTBindingSource.Count)
 
             oListe.txtFiltre.Text = "Martin"
-            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick())
+            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
             oListe.Button3.PerformClick()
         End Using
         oDonnees = New Composant().Charger_Liste_Clients

@@ -22,7 +22,7 @@ Public Class RapportTests
         Using oListe As New ucLISTE_CLIENT
             oListe.consulter_liste_clients()
             ' Le message de fin de rapport est une boîte modale : elle est fermée dès qu'elle s'ouvre.
-            Outils.Repondre(Of Form)(Sub(frm) frm.Close())
+            Outils.Repondre(Of Form)(Sub(frm) frm.Close(), Function(f) f.Text = "Echec" OrElse f.Text = "Information")
             oListe.sauver_rapport(sFichier)
         End Using
 
