@@ -14,4 +14,12 @@ Public Module lib_Saisie
         Next
     End Sub
 
+    ''' <summary>
+    ''' Adds a row and moves to it: Mono's BindingSource.AddNew leaves the position on the current
+    ''' row, where .NET's moves it to the new one.
+    ''' </summary>
+    Public Sub nouvelle_ligne(ByVal oSource As BindingSource)
+        oSource.Position = oSource.IndexOf(oSource.AddNew())
+    End Sub
+
 End Module

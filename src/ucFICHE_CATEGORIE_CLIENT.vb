@@ -45,7 +45,7 @@ Public Class ucFICHE_CATEGORIE_CLIENT
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             ''Mode Insertion
-            Me.CATEGORIE_CLIENTBindingSource.Position = Me.CATEGORIE_CLIENTBindingSource.IndexOf(Me.CATEGORIE_CLIENTBindingSource.AddNew())
+            nouvelle_ligne(Me.CATEGORIE_CLIENTBindingSource)
         Catch ex As Exception
         End Try
 

@@ -127,23 +127,9 @@ Public Class ucFICHE_CLIENT
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try
-            'Ouverture Formulaire Externe
-            oFExterne = New FExterne
             oucFICHE_TYPE_CLIENT = New ucFICHE_TYPE_CLIENT
-            'flag à False
-            brecharger_ucClient = False
-            oucFICHE_TYPE_CLIENT.Dock = DockStyle.Fill
-            oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_TYPE_CLIENT)
-            oFExterne.ShowDialog()
-
-            'Recharger
-            If brecharger_ucClient = True Then
-                recharger()
-            End If
-
+            ouvrir_FExterne(oucFICHE_TYPE_CLIENT)
             oucFICHE_TYPE_CLIENT = Nothing
-            oFExterne = Nothing
-
         Catch ex As Exception
 
         End Try
@@ -151,23 +137,9 @@ Public Class ucFICHE_CLIENT
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            'Ouverture Formulaire Externe
-            oFExterne = New FExterne
             oucFICHE_CATEGORIE_CLIENT = New ucFICHE_CATEGORIE_CLIENT
-            'flag à False
-            brecharger_ucClient = False
-            oucFICHE_CATEGORIE_CLIENT.Dock = DockStyle.Fill
-            oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_CATEGORIE_CLIENT)
-            oFExterne.ShowDialog()
-
-            'Recharger
-            If brecharger_ucClient = True Then
-                recharger()
-            End If
-
+            ouvrir_FExterne(oucFICHE_CATEGORIE_CLIENT)
             oucFICHE_CATEGORIE_CLIENT = Nothing
-            oFExterne = Nothing
-
         Catch ex As Exception
 
         End Try
@@ -182,29 +154,41 @@ Public Class ucFICHE_CLIENT
                 nCode_contact = Me.CONTACTBindingSource.Current("code_contact")
             End If
 
-            'Ouverture Formulaire Externe
-            oFExterne = New FExterne
             oucFICHE_CONTACT = New ucFICHE_CONTACT
-            'flag à False
-            brecharger_ucClient = False
-            oucFICHE_CONTACT.Dock = DockStyle.Fill
-            oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_CONTACT)
-            If sender Is btnConsulterContact Then oucFICHE_CONTACT.Consulter()
-            If sender Is btnModifierContact Then oucFICHE_CONTACT.modifier_contact()
-            If sender Is btnNouveauContact Then oucFICHE_CONTACT.nouveau_contact()
-            oFExterne.ShowDialog()
-
-            'Recharger
-            If brecharger_ucClient = True Then
-                recharger()
-            End If
-
+            ouvrir_FExterne(oucFICHE_CONTACT, Sub()
+                                                  If sender Is btnConsulterContact Then oucFICHE_CONTACT.Consulter()
+                                                  If sender Is btnModifierContact Then oucFICHE_CONTACT.modifier_contact()
+                                                  If sender Is btnNouveauContact Then oucFICHE_CONTACT.nouveau_contact()
+                                              End Sub)
             oucFICHE_CONTACT = Nothing
-            oFExterne = Nothing
-
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    '**
+    '* ouvrir_FExterne()
+    '* Ouvre une liste de valeurs ou une fiche contact dans le formulaire externe, puis recharge
+    '* la fiche si elle a enregistré quelque chose
+    '* Entrée: le contrôle à afficher, et ce qu'il faut lui faire avant l'affichage
+    '**
+    Private Sub ouvrir_FExterne(ByVal oControle As UserControl, Optional ByVal oPreparer As Action = Nothing)
+        'Ouverture Formulaire Externe
+        oFExterne = New FExterne
+        'flag à False
+        brecharger_ucClient = False
+        oControle.Dock = DockStyle.Fill
+        oFExterne.ToolStripContainer1.ContentPanel.Controls.Add(oControle)
+        ' The contact card loads before it is shown, with oFExterne already set for its status.
+        If oPreparer IsNot Nothing Then oPreparer()
+        oFExterne.ShowDialog()
+
+        'Recharger
+        If brecharger_ucClient = True Then
+            recharger()
+        End If
+
+        oFExterne = Nothing
     End Sub
 
     '**
@@ -212,17 +196,7 @@ Public Class ucFICHE_CLIENT
     '* Affiche le client nCode_Client
     '**
     Public Sub Consulter_Fiche_client()
-        RaiseEvent EtatmiseajourMainForm("Chargement ...")
-
-        Charger_dataset()
-        remplir_controls()
-        selectionner_ligne()
-
-        'Etat du form
-        sEtat = "Consulter"
-        Etats()
-
-        RaiseEvent EtatmiseajourMainForm("Prêt")
+        ouvrir_fiche("Consulter")
     End Sub
 
     '**
@@ -230,17 +204,7 @@ Public Class ucFICHE_CLIENT
     '* Modifier le client nCode_Client
     '**
     Public Sub Modifier_Fiche_client()
-        RaiseEvent EtatmiseajourMainForm("Chargement ...")
-
-        Charger_dataset()
-        remplir_controls()
-        selectionner_ligne()
-
-        'Etat du form
-        sEtat = "Modifier"
-        Etats()
-
-        RaiseEvent EtatmiseajourMainForm("Prêt")
+        ouvrir_fiche("Modifier")
     End Sub
 
     '**
@@ -248,14 +212,27 @@ Public Class ucFICHE_CLIENT
     '* Saisir un nouveau client
     '**
     Public Sub Nouveau_Fiche_client()
+        ouvrir_fiche("Nouveau")
+    End Sub
+
+    '**
+    '* ouvrir_fiche()
+    '* Charge les données, se place sur nCode_Client ou sur un nouveau client, et prend l'état
+    '* Entrée: l'état "Consulter", "Modifier" ou "Nouveau"
+    '**
+    Private Sub ouvrir_fiche(ByVal sNouvelEtat As String)
         RaiseEvent EtatmiseajourMainForm("Chargement ...")
 
         Charger_dataset()
         remplir_controls()
-        ajouter_ligne()
+        If sNouvelEtat = "Nouveau" Then
+            ajouter_ligne()
+        Else
+            selectionner_ligne()
+        End If
 
         'Etat du form
-        sEtat = "Nouveau"
+        sEtat = sNouvelEtat
         Etats()
 
         RaiseEvent EtatmiseajourMainForm("Prêt")
@@ -345,8 +322,7 @@ Public Class ucFICHE_CLIENT
     '**
     Public Sub ajouter_ligne()
         Try
-            ' Mono's currency manager leaves the position on the current row: move it to the new one.
-            Me.CLIENTBindingSource.Position = Me.CLIENTBindingSource.IndexOf(Me.CLIENTBindingSource.AddNew())
+            nouvelle_ligne(Me.CLIENTBindingSource)
         Catch ex As Exception
 
         End Try

@@ -420,7 +420,7 @@ Public Class ucFICHE_CONTACT
 
         Try
             'Ajout d'un enregistrement
-            Me.CONTACTBindingSource.Position = Me.CONTACTBindingSource.IndexOf(Me.CONTACTBindingSource.AddNew())
+            nouvelle_ligne(Me.CONTACTBindingSource)
 
             'Vider les comboBox
             Type_contactComboBox.SelectedIndex = -1

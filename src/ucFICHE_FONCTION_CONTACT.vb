@@ -23,7 +23,7 @@ Public Class ucFICHE_FONCTION_CONTACT
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            Me.FONCTION_CONTACTBindingSource.Position = Me.FONCTION_CONTACTBindingSource.IndexOf(Me.FONCTION_CONTACTBindingSource.AddNew())
+            nouvelle_ligne(Me.FONCTION_CONTACTBindingSource)
         Catch ex As Exception
 
         End Try

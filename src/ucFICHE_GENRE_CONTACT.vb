@@ -29,7 +29,7 @@ Public Class ucFICHE_GENRE_CONTACT
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
 
-            Me.GENRE_CONTACTBindingSource.Position = Me.GENRE_CONTACTBindingSource.IndexOf(Me.GENRE_CONTACTBindingSource.AddNew())
+            nouvelle_ligne(Me.GENRE_CONTACTBindingSource)
 
         Catch ex As Exception
         End Try

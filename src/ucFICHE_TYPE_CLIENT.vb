@@ -22,7 +22,7 @@ Public Class ucFICHE_TYPE_CLIENT
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             ' If AddNew fails the error is ignored, but the screen still enters Nouveau.
-            Me.TYPE_CLIENTBindingSource.Position = Me.TYPE_CLIENTBindingSource.IndexOf(Me.TYPE_CLIENTBindingSource.AddNew())
+            nouvelle_ligne(Me.TYPE_CLIENTBindingSource)
         Catch ex As Exception
 
         End Try

@@ -21,7 +21,7 @@ Public Class ucFICHE_TYPE_CONTACT
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            Me.TYPE_CONTACTBindingSource.Position = Me.TYPE_CONTACTBindingSource.IndexOf(Me.TYPE_CONTACTBindingSource.AddNew())
+            nouvelle_ligne(Me.TYPE_CONTACTBindingSource)
 
 
         Catch ex As Exception

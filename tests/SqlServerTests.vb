@@ -14,13 +14,14 @@ Public Class SqlServerTests
     End Sub
 
     ''' <summary>
-    ''' Une base neuve choisie comme FConnexion la choisit en mode « Base SQL Server ».
+    ''' Une base neuve choisie comme FConnexion la choisit en mode « Base SQL Server », avec le
+    ''' compte SQL Server sa par défaut.
     ''' </summary>
-    Private Sub NouvelleBaseSql()
+    Private Sub NouvelleBaseSql(Optional ByVal sConnexion As String = "Integrated Security=False;User Id=sa;Password=secret")
         Dim sNom As String = "GC" & Guid.NewGuid.ToString("N")
         oServeur.NouvelleBase(sNom)
         FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = "SQL"
-        FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Data Source=.\SQLEXPRESS;Initial Catalog=" & sNom & ";Integrated Security=False;User Id=sa;Password=secret"
+        FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Data Source=.\SQLEXPRESS;Initial Catalog=" & sNom & ";" & sConnexion
     End Sub
 
     <Fact>
@@ -104,10 +105,7 @@ Public Class SqlServerTests
     <Fact>
     Public Sub Connexion_Windows_par_Kerberos()
         oServeur.DemarrerRoyaume()
-        Dim sNom As String = "GC" & Guid.NewGuid.ToString("N")
-        oServeur.NouvelleBase(sNom)
-        FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = "SQL"
-        FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Data Source=.\SQLEXPRESS;Initial Catalog=" & sNom & ";Integrated Security=True;"
+        NouvelleBaseSql("Integrated Security=True;")
         Assert.Equal(0, New Composant().Charger_Liste_Clients.CLIENT.Count)
     End Sub
 

@@ -315,9 +315,9 @@ Friend Class Session
                 If sTexte.TrimStart().StartsWith("SELECT", StringComparison.OrdinalIgnoreCase) Then
                     Dim nLignes As Long = 0
                     Using oLecteur As SqliteDataReader = oCommande.ExecuteReader()
-                        Colonnes(oLecteur, w)
+                        Dim bEntiers As Boolean() = Colonnes(oLecteur, w)
                         While oLecteur.Read()
-                            Ligne(oLecteur, w)
+                            Ligne(oLecteur, bEntiers, w)
                             nLignes += 1
                         End While
                     End Using
@@ -333,18 +333,17 @@ Friend Class Session
         End Try
     End Function
 
-    Private Shared Function Entier(ByVal oLecteur As SqliteDataReader, ByVal i As Integer) As Boolean
-        Return oLecteur.GetDataTypeName(i).StartsWith("INT", StringComparison.OrdinalIgnoreCase)
-    End Function
-
     ''' <summary>
-    ''' COLMETADATA : INTEGER en int (INTN 4), le reste en nvarchar(4000).
+    ''' COLMETADATA : INTEGER en int (INTN 4), le reste en nvarchar(4000). Retourne, par colonne, si
+    ''' elle est entière.
     ''' </summary>
-    Private Shared Sub Colonnes(ByVal oLecteur As SqliteDataReader, ByVal w As BinaryWriter)
+    Private Shared Function Colonnes(ByVal oLecteur As SqliteDataReader, ByVal w As BinaryWriter) As Boolean()
+        Dim bEntiers(oLecteur.FieldCount - 1) As Boolean
         w.Write(CByte(&H81)) : w.Write(CShort(oLecteur.FieldCount))
         For i As Integer = 0 To oLecteur.FieldCount - 1
+            bEntiers(i) = oLecteur.GetDataTypeName(i).StartsWith("INT", StringComparison.OrdinalIgnoreCase)
             w.Write(0) : w.Write(CShort(&H9))
-            If Entier(oLecteur, i) Then
+            If bEntiers(i) Then
                 w.Write(CByte(&H26)) : w.Write(CByte(4))
             Else
                 w.Write(CByte(&HE7)) : w.Write(CShort(8000)) : w.Write(oCollation)
@@ -352,13 +351,14 @@ Friend Class Session
             Dim sNom As String = oLecteur.GetName(i)
             w.Write(CByte(sNom.Length)) : w.Write(Encoding.Unicode.GetBytes(sNom))
         Next
-    End Sub
+        Return bEntiers
+    End Function
 
-    Private Shared Sub Ligne(ByVal oLecteur As SqliteDataReader, ByVal w As BinaryWriter)
+    Private Shared Sub Ligne(ByVal oLecteur As SqliteDataReader, ByVal bEntiers As Boolean(), ByVal w As BinaryWriter)
         w.Write(CByte(&HD1))
         For i As Integer = 0 To oLecteur.FieldCount - 1
             Dim bNul As Boolean = oLecteur.IsDBNull(i)
-            If Entier(oLecteur, i) Then
+            If bEntiers(i) Then
                 If bNul Then
                     w.Write(CByte(0))
                 Else
