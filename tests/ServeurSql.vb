@@ -2,12 +2,12 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' Le remplaçant de SQL Server (stubs/SqlServer), démarré une fois pour les tests sur un dossier
-''' de données neuf, avec le compte sa / secret.
+''' de données neuf (avec des majuscules dans son chemin), avec le compte sa / secret.
 ''' </summary>
 Public Class ServeurSql
     Implements IDisposable
 
-    Public ReadOnly Property Dossier As String = IO.Path.Combine(IO.Path.GetTempPath(), "gc_sql_" & Guid.NewGuid.ToString("N"))
+    Public ReadOnly Property Dossier As String = IO.Path.Combine(IO.Path.GetTempPath(), "SqlServeur_" & Guid.NewGuid.ToString("N"))
     Private ReadOnly oProcessus As Process
 
     Public Sub New()

@@ -1,8 +1,8 @@
 ' Stand-in for SQL Server, which cannot be had here: a small TDS server for Mono's SqlClient on
 ' 127.0.0.1 (port 1433 unless -port says otherwise), the SQL Browser on UDP 127.0.0.1:1434 for
-' named instances, and user instances on a Unix socket in the data folder. Databases are SQLite
-' files made from src/GESTION_COMMERCIALE.sql: Initial Catalog=<base> opens <dossier>/<base>.mdf,
-' AttachDbFilename=<fichier> opens that file.
+' named instances, and user instances on a Unix socket named after the data folder. Databases
+' are SQLite files made from src/GESTION_COMMERCIALE.sql: Initial Catalog=<base> opens
+' <dossier>/<base>.mdf, AttachDbFilename=<fichier> opens that file.
 '
 ' Usage: mono SqlServer.exe -dossier <dossier> [-port 1433] [-instance SQLEXPRESS]
 '        [-compte utilisateur:motdepasse]... [-journal]
@@ -21,11 +21,16 @@ Public Module Serveur
     Friend ReadOnly oComptes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     ''' <summary>
-    ''' Chemin du socket Unix des instances utilisateur.
+    ''' Chemin du socket Unix des instances utilisateur. Le SqlClient de Mono met en minuscules le
+    ''' nom de tube reçu avant d'en faire un chemin : le socket est dans /tmp, nommé d'après le MD5
+    ''' du chemin du dossier de données (stubs/kerberos/royaume.sh en tire le même nom).
     ''' </summary>
     Friend ReadOnly Property CheminInstance As String
         Get
-            Return Path.Combine(sDossier, "instance.sock")
+            Using oMd5 As System.Security.Cryptography.MD5 = System.Security.Cryptography.MD5.Create()
+                Dim oEmpreinte As Byte() = oMd5.ComputeHash(Encoding.UTF8.GetBytes(sDossier.TrimEnd("/"c)))
+                Return "/tmp/sqlserveur-" & BitConverter.ToString(oEmpreinte).Replace("-", "").ToLowerInvariant() & ".sock"
+            End Using
         End Get
     End Property
 

@@ -48,11 +48,12 @@ if [ ! -f "$DOSSIER/principal" ]; then
     kadmin.local -r "$ROYAUME" -q "addprinc -pw $MOT_DE_PASSE $UTILISATEUR" > /dev/null 2>&1
 fi
 # Services that the client names with ".\SQLEXPRESS", "localhost" and the user instance, whose
-# socket path stands after "pipe" with its slashes escaped.
+# socket path (/tmp/sqlserveur-<MD5 of the data folder's path>.sock, as the server names it)
+# stands after "pipe" with its slashes escaped.
 for HOTE in localhost "$(hostname)"; do
     SERVICES=("$HOTE:sqlexpress" "$HOTE:SQLEXPRESS" "$HOTE:1433" "$HOTE")
     for DONNEES in "$@"; do
-        SERVICES+=("$HOTE:pipe$(cd "$DONNEES" && pwd | sed 's|/|\\/|g')\\/instance.sock")
+        SERVICES+=("$HOTE:pipe\\/tmp\\/sqlserveur-$(cd "$DONNEES" && pwd | tr -d '\n' | md5sum | cut -c1-32).sock")
     done
     for SERVICE in "${SERVICES[@]}"; do
         kadmin.local -r "$ROYAUME" -q "addprinc -randkey MSSQLSvc/$SERVICE" > /dev/null 2>&1 || true
