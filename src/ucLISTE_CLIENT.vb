@@ -340,7 +340,13 @@ Public Class ucLISTE_CLIENT
             ' released before the default handler opens it.
             excelbook.Close()
             excelapp.Quit()
-            Process.Start(schemin)
+            ' Mono's Process.Start on a document fails with "Access denied" without running the
+            ' desktop's opener: elsewhere than on Windows the file is handed to xdg-open.
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+                Process.Start(schemin)
+            Else
+                Process.Start("xdg-open", """" & schemin & """")
+            End If
 
             MessageBox.Show("Le rapport a été généré avec succés", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             RaiseEvent EtatmiseajourMainForm("Prêt")

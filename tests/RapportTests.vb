@@ -19,12 +19,17 @@ Public Class RapportTests
         oComposant.Sauver_client(oDonnees)
 
         Dim sFichier As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".xls")
+        Dim sMessage As String = Nothing
         Using oListe As New ucLISTE_CLIENT
             oListe.consulter_liste_clients()
             ' Le message de fin de rapport est une boîte modale : elle est fermée dès qu'elle s'ouvre.
-            Outils.Repondre(Of Form)(Sub(frm) frm.Close(), Function(f) f.Text = "Echec" OrElse f.Text = "Information")
+            Outils.Repondre(Of Form)(Sub(frm)
+                                         sMessage = frm.Text
+                                         frm.Close()
+                                     End Sub, Function(f) f.Text = "Echec" OrElse f.Text = "Information")
             oListe.sauver_rapport(sFichier)
         End Using
+        Assert.Equal("Information", sMessage)
 
         Dim sLignes As String() = IO.File.ReadAllLines(sFichier)
         Assert.Equal(3, sLignes.Length)
