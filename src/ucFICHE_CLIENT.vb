@@ -18,6 +18,15 @@ Public Class ucFICHE_CLIENT
     Private WithEvents oucFICHE_CONTACT As FreeGestionCommerciale.ucFICHE_CONTACT
     Public Event EtatmiseajourMainForm(ByVal statut As String)
 
+    Private Sub ucFICHE_CLIENT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Mono writes a box into the row whenever it loses focus, typed in or not (.NET writes only
+        ' a changed box), so a new client took "" for the fields that the SQL binds as integers:
+        ' an empty box writes DBNull there, as an untouched field stays on .NET.
+        For Each oZone As TextBox In {Code_postal_clientTextBox, Telephone_clientTextBox, Portable_clientTextBox, Fax_clientTextBox}
+            AddHandler oZone.DataBindings("Text").Parse, Sub(oLiaison, eValeur) If eValeur.Value.Equals("") Then eValeur.Value = DBNull.Value
+        Next
+    End Sub
+
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         'Nouveau
         ajouter_ligne()
@@ -117,6 +126,12 @@ Public Class ucFICHE_CLIENT
     Private Sub Type_clientComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Type_clientComboBox.DropDownClosed, Categorie_clientComboBox.DropDownClosed
         sEtat = "Modifier"
         Etats()
+    End Sub
+
+    Private Sub CLIENTBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CLIENTBindingSource.CurrentChanged
+        ' Before the grid takes the contacts of another client (Mono keeps the position, see
+        ' remplir_controls).
+        Me.CONTACTBindingSource.Position = 0
     End Sub
 
     Private Sub Nom_clientTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Nom_clientTextBox.KeyPress, Addresse_clientTextBox.KeyPress, Code_postal_clientTextBox.KeyPress, Ville_clientTextBox.KeyPress, Telephone_clientTextBox.KeyPress, Portable_clientTextBox.KeyPress, Fax_clientTextBox.KeyPress, Site_web_clientTextBox.KeyPress
@@ -286,10 +301,24 @@ Public Class ucFICHE_CLIENT
             Me.Categorie_clientComboBox.DisplayMember = "categorie_client"
 
             'Client et ses contacts par la relation CLIENTCONTACT
+            ' Mono keeps a position while the list under it is replaced and reads the row there
+            ' before the new list is reset: past the new list's end it throws and leaves the old
+            ' bindings. The clients start again from the first, and the grid is bound again once
+            ' its list is in place (Mono matches its columns to the fields only when it is bound).
+            Me.CONTACTDataGridView.DataSource = Nothing
+            Me.CLIENTBindingSource.Position = 0
             Me.CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet
             Me.CLIENTBindingSource.DataMember = "CLIENT"
             Me.CONTACTBindingSource.DataSource = Me.CLIENTBindingSource
             Me.CONTACTBindingSource.DataMember = "CLIENTCONTACT"
+            ' Mono makes the grid's columns from the properties of the list itself when the
+            ' relation is empty, and keeps them: the grid gets the contact fields once.
+            If Me.CONTACTDataGridView.AutoGenerateColumns Then
+                Me.CONTACTDataGridView.AutoGenerateColumns = False
+                For Each oColonne As DataColumn In Me.GESTION_COMMERCIALEDataSet.CONTACT.Columns
+                    Me.CONTACTDataGridView.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = oColonne.ColumnName, .HeaderText = oColonne.ColumnName.Replace("_", " ")})
+                Next
+            End If
             Me.CONTACTDataGridView.DataSource = Me.CONTACTBindingSource
 
         Catch ex As Exception

@@ -354,6 +354,9 @@ Public Class ucFICHE_CONTACT
 
         Try
             'Codes
+            ' Mono keeps the position while the list under it is replaced; past the end of the
+            ' new list it throws there and leaves the old bindings. Start from the first contact.
+            Me.CONTACTBindingSource.Position = 0
             Me.CLIENTBindingSource.DataSource = Me.GESTION_COMMERCIALEDataSet.CLIENT
             ' Binding through the CLIENTCONTACT relation shows only the contact rows of the
             ' current filtered client. Mono drops the filter when CONTACTBindingSource is bound

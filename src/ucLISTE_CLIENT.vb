@@ -150,6 +150,9 @@ Public Class ucLISTE_CLIENT
             ' stored.
             cboFiltre.SelectedIndex = 0
 
+            ' Mono keeps the position while the list under it is replaced: past the end of a
+            ' shorter list the grid throws, and a later click ends the program. Start from the top.
+            CLIENTBindingSource.Position = 0
             CLIENTBindingSource.DataSource = GESTION_COMMERCIALEDataSet.CLIENT
             CLIENTDataGridView.DataSource = CLIENTBindingSource
 

@@ -66,12 +66,21 @@ Public Class FicheClientTests
     Public Sub Nouveau_client_enregistre()
         oMainForm.NouveauClientToolStripMenuItem1.PerformClick()
         Saisir(Fiche.Nom_clientTextBox, "Bernard")
+        Saisir(Fiche.Code_postal_clientTextBox, "44000")
         Saisir(Fiche.Ville_clientTextBox, "Nantes")
         Saisir(Fiche.Type_clientComboBox, "Livraison")
         Fiche.tsSauvegarder.PerformClick()
         Assert.Equal("Nantes", Executer("SELECT ville_client FROM CLIENT WHERE nom_client = 'Bernard'"))
+        Assert.Equal(44000L, Executer("SELECT code_postal_client FROM CLIENT WHERE nom_client = 'Bernard'"))
         Assert.Equal("Livraison", Executer("SELECT type_client FROM CLIENT WHERE nom_client = 'Bernard'"))
         Assert.Equal("3", Fiche.Code_clientLabel1.Text)
+
+        ' Un second client sans code postal : la zone, vide, est quittée sans saisie.
+        Fiche.ToolStripButton1.PerformClick()
+        Saisir(Fiche.Nom_clientTextBox, "Petit")
+        Saisir(Fiche.Code_postal_clientTextBox, "")
+        Fiche.tsSauvegarder.PerformClick()
+        Assert.Equal(DBNull.Value, Executer("SELECT code_postal_client FROM CLIENT WHERE nom_client = 'Petit'"))
     End Sub
 
     <Fact>
@@ -94,6 +103,44 @@ Public Class FicheClientTests
         Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
         Fiche.ToolStripButton2.PerformClick()
         Assert.Equal("Dupont", Executer("SELECT group_concat(nom_client) FROM CLIENT"))
+    End Sub
+
+    <Fact>
+    Public Sub Contacts_du_premier_client_d_une_base_vide()
+        ' Le contact attend le client 1, que la base vide donnera au premier client enregistré.
+        Executer("DELETE FROM CLIENT; INSERT INTO CONTACT (code_client, nom_contact) VALUES (1, 'Durand');")
+        oMainForm.NouveauClientToolStripMenuItem1.PerformClick()
+        Saisir(Fiche.Nom_clientTextBox, "Bernard")
+        Fiche.tsSauvegarder.PerformClick()
+        Assert.Equal("nom contact", Fiche.CONTACTDataGridView.Columns(5).HeaderText)
+        Assert.Equal("Durand", Fiche.CONTACTDataGridView.Rows(0).Cells(5).Value)
+    End Sub
+
+    <Fact>
+    Public Sub Client_suivant_avec_moins_de_contacts()
+        Executer("INSERT INTO CONTACT (code_client, nom_contact) VALUES (1, 'Durand'), (1, 'Petit'), (2, 'Leroy');")
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(0).Cells(0)
+        Liste.btnLister.PerformClick()
+        Fiche.CONTACTDataGridView.CurrentCell = Fiche.CONTACTDataGridView.Rows(1).Cells(0)
+        Fiche.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("Martin", Fiche.Nom_clientTextBox.Text)
+        Assert.Equal("Leroy", CType(Fiche.CONTACTBindingSource.Current, DataRowView)("nom_contact"))
+    End Sub
+
+    <Fact>
+    Public Sub Fiche_rechargee_apres_suppression_ailleurs()
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
+        Liste.btnLister.PerformClick()
+        Executer("DELETE FROM CLIENT WHERE code_client = 2")
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(0).Cells(0)
+        Liste.Button2.PerformClick()
+        Assert.Equal("Dupont", Fiche.Nom_clientTextBox.Text)
+        Saisir(Fiche.Ville_clientTextBox, "Marseille")
+        Fiche.tsSauvegarder.PerformClick()
+        Assert.Equal("Marseille", Executer("SELECT ville_client FROM CLIENT WHERE code_client = 1"))
     End Sub
 
     <Fact>
@@ -128,8 +175,11 @@ Public Class FicheClientTests
     End Sub
 
     <Fact>
-    Public Sub Genre_ajoute_depuis_la_fiche_contact()
-        oMainForm.ConsulterLesFichesClientsToolStripMenuItem.PerformClick()
+    Public Sub Genre_ajoute_depuis_la_fiche_contact_puis_contact_enregistre()
+        Executer("INSERT INTO TYPE_CONTACT VALUES ('Commercial'); INSERT INTO FONCTION_CONTACT VALUES ('Directrice');")
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
+        Liste.btnLister.PerformClick()
         Outils.Repondre(Of FExterne)(Sub(frm)
                                          Dim oContact = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_CONTACT).Single
                                          Outils.Repondre(Of FExterne)(Sub(frmGenre)
@@ -141,24 +191,65 @@ Public Class FicheClientTests
                                                                       End Sub, Function(f) f IsNot frm)
                                          oContact.Button1.PerformClick()
                                          Assert.Equal(1, oContact.Genre_contactComboBox.Items.Count)
+                                         ' Après le rechargement, un nouveau contact reçoit le client de la fiche.
+                                         oContact.tsAnnuler.PerformClick()
+                                         oContact.ToolStripButton1.PerformClick()
+                                         Saisir(oContact.Type_contactComboBox, "Commercial")
+                                         Saisir(oContact.Genre_contactComboBox, "Madame")
+                                         Saisir(oContact.Fonction_contactComboBox, "Directrice")
+                                         Saisir(oContact.Nom_contactTextBox, "Blanc")
+                                         oContact.tsSauvegarder.PerformClick()
                                          frm.Close()
                                      End Sub)
         Fiche.btnNouveauContact.PerformClick()
         Assert.Equal("Madame", Executer("SELECT genre_contact FROM GENRE_CONTACT"))
+        Assert.Equal(2L, Executer("SELECT code_client FROM CONTACT WHERE nom_contact = 'Blanc'"))
+    End Sub
+
+    <Fact>
+    Public Sub Fiche_contact_rechargee_sur_les_contacts_du_client()
+        Executer("INSERT INTO CONTACT (code_client, nom_contact) VALUES (2, 'Durand');")
+        Dim sNom As String = Nothing
+        oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
+        Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
+        Liste.btnLister.PerformClick()
+        Outils.Repondre(Of FExterne)(Sub(frm)
+                                         Dim oContact = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_CONTACT).Single
+                                         Outils.Repondre(Of FExterne)(Sub(frmType)
+                                                                          Dim oType = frmType.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_TYPE_CONTACT).Single
+                                                                          oType.ToolStripButton1.PerformClick()
+                                                                          Saisir(oType.Type_contactTextBox, "Technique")
+                                                                          oType.tsSauvegarder.PerformClick()
+                                                                          frmType.Close()
+                                                                      End Sub, Function(f) f IsNot frm)
+                                         ' Le nouveau contact, non enregistré, disparaît au rechargement.
+                                         oContact.Button5.PerformClick()
+                                         sNom = oContact.Nom_contactTextBox.Text
+                                         frm.Close()
+                                     End Sub)
+        Fiche.btnNouveauContact.PerformClick()
+        Assert.Equal("Durand", sNom)
     End Sub
 
     <Fact>
     Public Sub Type_client_ajoute_depuis_la_fiche()
+        Dim nValeurs, nLignes As Integer
         oMainForm.ConsulterLesFichesClientsToolStripMenuItem.PerformClick()
         Outils.Repondre(Of FExterne)(Sub(frm)
                                          Dim oType = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_TYPE_CLIENT).Single
                                          oType.ToolStripButton1.PerformClick()
                                          Saisir(oType.Type_clientTextBox, "Export")
                                          oType.tsSauvegarder.PerformClick()
+                                         oType.ToolStripButton1.PerformClick()
+                                         Saisir(oType.Type_clientTextBox, "Import")
+                                         oType.tsSauvegarder.PerformClick()
+                                         nValeurs = oType.TYPE_CLIENTBindingSource.Count
+                                         nLignes = oType.TYPE_CLIENTDataGridView.Rows.Count
                                          frm.Close()
                                      End Sub)
         Fiche.Button5.PerformClick()
-        Assert.Equal(3, Fiche.GESTION_COMMERCIALEDataSet.TYPE_CLIENT.Count)
+        Assert.Equal(4, Fiche.GESTION_COMMERCIALEDataSet.TYPE_CLIENT.Count)
+        Assert.Equal(nValeurs, nLignes)
         Assert.Equal(1L, Executer("SELECT count(*) FROM TYPE_CLIENT WHERE type_client = 'Export'"))
     End Sub
 
