@@ -173,6 +173,10 @@ Public Class ucFICHE_CONTACT
                 ' Reloading brings the edited types, kinds or roles into the combo lists.
                 Charger_dataset()
                 remplir_controls()
+                ' The reload drops the entry in progress and its new row: back to Consulter, or
+                ' Annuler would remove the stored contact now current.
+                sEtat = "Consulter"
+                Etats()
                 'Flag à 'False' à nouveau
                 brecharger_ucContact = False
             End If
@@ -202,6 +206,8 @@ Public Class ucFICHE_CONTACT
             If brecharger_ucContact = True Then
                 Charger_dataset()
                 remplir_controls()
+                sEtat = "Consulter"
+                Etats()
                 'Flag à 'False' à nouveau
                 brecharger_ucContact = False
             End If
@@ -229,6 +235,8 @@ Public Class ucFICHE_CONTACT
             If brecharger_ucContact = True Then
                 Charger_dataset()
                 remplir_controls()
+                sEtat = "Consulter"
+                Etats()
                 'Flag à 'False' à nouveau
                 brecharger_ucContact = False
             End If

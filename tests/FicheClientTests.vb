@@ -210,6 +210,7 @@ Public Class FicheClientTests
     Public Sub Fiche_contact_rechargee_sur_les_contacts_du_client()
         Executer("INSERT INTO CONTACT (code_client, nom_contact) VALUES (2, 'Durand');")
         Dim sNom As String = Nothing
+        Dim nContacts As Integer
         oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
         Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
         Liste.btnLister.PerformClick()
@@ -225,10 +226,13 @@ Public Class FicheClientTests
                                          ' Le nouveau contact, non enregistré, disparaît au rechargement.
                                          oContact.Button5.PerformClick()
                                          sNom = oContact.Nom_contactTextBox.Text
+                                         oContact.tsAnnuler.PerformClick()
+                                         nContacts = oContact.CONTACTBindingSource.Count
                                          frm.Close()
                                      End Sub)
         Fiche.btnNouveauContact.PerformClick()
         Assert.Equal("Durand", sNom)
+        Assert.Equal(1, nContacts)
     End Sub
 
     <Fact>
