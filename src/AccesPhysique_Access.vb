@@ -169,7 +169,7 @@ Public Class AccesPhysique_Access
                 .Connection = MaConnection
                 .CommandType = CommandType.Text
                 ' code_client is left out, so a new client's key comes from the database and not
-                ' from the row in Cible.
+                ' from the row in Cible; lire_code reads it back into the row.
                 .CommandText = "INSERT INTO CLIENT (type_client, categorie_client, nom_client, addresse_client, code_postal_client, ville_client, telephone_client, portable_client, fax_client, site_web_client) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
                 .Parameters.Add(New OleDbParameter("type_client", OleDbType.WChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "type_client", DataRowVersion.Current, False, Nothing))
                 .Parameters.Add(New OleDbParameter("categorie_client", OleDbType.WChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "categorie_client", DataRowVersion.Current, False, Nothing))
@@ -196,6 +196,7 @@ Public Class AccesPhysique_Access
             MonAdaptateur.UpdateCommand = MaCommandeUpdate
             MonAdaptateur.InsertCommand = MaCommandeInsert
             MonAdaptateur.DeleteCommand = MaCommandeDelete
+            AddHandler MonAdaptateur.RowUpdated, AddressOf lire_code
 
             ' Update sends one statement per added, modified or deleted row of Cible and skips
             ' unchanged rows. A table with no pending changes returns 0 without running any
@@ -269,7 +270,8 @@ Public Class AccesPhysique_Access
             With MaCommandeInsert
                 .Connection = MaConnection
                 .CommandType = CommandType.Text
-                ' code_contact is left out, so a new contact's key comes from the database.
+                ' code_contact is left out, so a new contact's key comes from the database, and
+                ' lire_code reads it back into the row.
                 ' code_client is inserted from the row, so the row must carry the key of the
                 ' client it belongs to.
                 .CommandText = "INSERT INTO CONTACT (code_client, type_contact, genre_contact, fonction_contact, nom_contact, prenom_contact, addresse_contact, addresse2_contact, ville_contact, codepostal_contact, pays_contact, email_contact, telephone_contact, portable_contact, fax_contact) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
@@ -303,6 +305,7 @@ Public Class AccesPhysique_Access
             MonAdaptateur.UpdateCommand = MaCommandeUpdate
             MonAdaptateur.InsertCommand = MaCommandeInsert
             MonAdaptateur.DeleteCommand = MaCommandeDelete
+            AddHandler MonAdaptateur.RowUpdated, AddressOf lire_code
 
             ' Same rules as for clients: one statement per changed row, no transaction, and a
             ' DBConcurrencyException when an update or delete matches no stored contact.
@@ -625,6 +628,21 @@ Public Class AccesPhysique_Access
         Return nbr
 
     End Function
+
+    ''' <summary>
+    ''' After each INSERT of a client or contact, reads the key that the database gave the row into
+    ''' it, on the connection that the update still holds open, so that a later update of the row,
+    ''' or a contact of the client, carries the stored key.
+    ''' </summary>
+    Private Sub lire_code(ByVal sender As Object, ByVal e As System.Data.Common.RowUpdatedEventArgs)
+        If e.StatementType = StatementType.Insert And e.Status = UpdateStatus.Continue Then
+            Dim MaCommande As New OleDbCommand
+            MaCommande.Connection = e.Command.Connection
+            MaCommande.CommandType = CommandType.Text
+            MaCommande.CommandText = "SELECT @@IDENTITY"
+            e.Row(e.Row.Table.PrimaryKey(0)) = MaCommande.ExecuteScalar()
+        End If
+    End Sub
 
     ''' <summary>
     ''' Supplies the connection string that every load and save uses.

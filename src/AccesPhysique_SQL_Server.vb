@@ -438,9 +438,8 @@ Public Class AccesPhysique_SQL_Server
             With SQLCmdI
                 .Connection = SQLDb
                 .CommandType = CommandType.Text
-                ' The client code column is not inserted, so the server must supply it. Nothing is
-                ' read back after the INSERT. The code held in the new local row is therefore not
-                ' the server's until the table is loaded again.
+                ' The client code column is not inserted, so the server must supply it; lire_code
+                ' reads it back into the new local row after the INSERT.
                 .CommandText = "INSERT INTO " & GestClients.TABLE_CLIENT & " (" & _
                                 GestClients.ENTETE_TYPE_CLIENT & "," & _
                                 GestClients.ENTETE_CATEGORIE_CLIENT & "," & _
@@ -650,6 +649,7 @@ Public Class AccesPhysique_SQL_Server
             SQLDa.UpdateCommand = SQLCmdU
             SQLDa.InsertCommand = SQLCmdI
             SQLDa.DeleteCommand = SQLCmdD
+            AddHandler SQLDa.RowUpdated, AddressOf lire_code
 
             ' Update sends InsertCommand for each Added row, UpdateCommand for each Modified row
             ' and DeleteCommand for each Deleted row, in the table's row order. Unchanged rows are
@@ -962,10 +962,9 @@ Public Class AccesPhysique_SQL_Server
             With SQLCmdI
                 .Connection = SQLDb
                 .CommandType = CommandType.Text
-                ' The contact code is not inserted, so the server must supply it. Nothing is read
-                ' back, so the new local row keeps its local code until CONTACT is reloaded. The
-                ' client code is inserted and must refer to a client the server already holds if a
-                ' foreign key exists.
+                ' The contact code is not inserted, so the server must supply it; lire_code reads
+                ' it back into the new local row. The client code is inserted and must refer to a
+                ' client the server already holds if a foreign key exists.
                 .CommandText = "INSERT INTO [dbo].[" & GestContacts.TABLE_CONTACT & "] (" & _
                    "[" & GestContacts.ENTETE_CODE_CLIENT & "], " & _
                    "[" & GestContacts.ENTETE_TYPE_CONTACT & "], " & _
@@ -1256,6 +1255,7 @@ Public Class AccesPhysique_SQL_Server
             SQLDa.UpdateCommand = SQLCmdU
             SQLDa.InsertCommand = SQLCmdI
             SQLDa.DeleteCommand = SQLCmdD
+            AddHandler SQLDa.RowUpdated, AddressOf lire_code
 
             ' Same row-by-row semantics as the client save. If a contact UPDATE or DELETE matches
             ' no row, a DBConcurrencyException is raised and the rows before it stay saved.
@@ -1917,6 +1917,18 @@ Public Class AccesPhysique_SQL_Server
         End Try
         Return res
     End Function
+
+    ''' <summary>
+    ''' After each INSERT of a client or contact, reads the key that the server gave the row into
+    ''' it, on the connection that the update still holds open, so that a later update of the row,
+    ''' or a contact of the client, carries the stored key.
+    ''' </summary>
+    Private Sub lire_code(ByVal sender As Object, ByVal e As SqlRowUpdatedEventArgs)
+        If e.StatementType = StatementType.Insert And e.Status = UpdateStatus.Continue Then
+            Dim SQLCmd As New SqlCommand("SELECT @@IDENTITY", e.Command.Connection)
+            e.Row(e.Row.Table.PrimaryKey(0)) = SQLCmd.ExecuteScalar()
+        End If
+    End Sub
 #End Region
 
 End Class

@@ -136,7 +136,7 @@ Public Class FConnexion
                         Me.Close()
 
                     Catch ex As Exception
-
+                        Me.Cursor = Cursors.Default
                         MessageBox.Show(ex.Message.ToString)
 
                     End Try
@@ -160,7 +160,9 @@ Public Class FConnexion
                     End If
                 Else
                     If txtServer_SQL_Fichier.Text <> String.Empty And TxtCheminSQL_Fichier.Text <> String.Empty Then
-                        cnSQL.ConnectionString = "Data Source=" + txtServer_SQL_Fichier.Text + ";AttachDbFilename=" + TxtCheminSQL_Fichier.Text + ";Integrated Security=False;User Id=" + txtNom_utilisateurSQL_Fichier.Text + ";Password=" + txtMot_passeSQL_Fichier.Text + ";Connect Timeout=30;User Instance=True;Persist Security Info=True"
+                        ' A user instance needs Windows authentication: with a SQL Server login the
+                        ' file is attached to the instance itself.
+                        cnSQL.ConnectionString = "Data Source=" + txtServer_SQL_Fichier.Text + ";AttachDbFilename=" + TxtCheminSQL_Fichier.Text + ";Integrated Security=False;User Id=" + txtNom_utilisateurSQL_Fichier.Text + ";Password=" + txtMot_passeSQL_Fichier.Text + ";Connect Timeout=30;Persist Security Info=True"
                     Else
                         MessageBox.Show("veuillez renseigner les champs Serveur et chemin vers le fichier de base de données (.mdf)", "Attention", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
@@ -179,7 +181,7 @@ Public Class FConnexion
                     Me.Close()
 
                 Catch ex As Exception
-
+                    Me.Cursor = Cursors.Default
                     MessageBox.Show(ex.Message.ToString)
 
                 End Try
@@ -216,7 +218,7 @@ Public Class FConnexion
                     Me.Close()
 
                 Catch ex As Exception
-
+                    Me.Cursor = Cursors.Default
                     MessageBox.Show(ex.Message.ToString)
 
                 End Try
@@ -248,7 +250,7 @@ Public Class FConnexion
                         Me.Cursor = Cursors.Default
                         MessageBox.Show("Le test de la connexion a réussie", "Nom Application", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Catch ex As Exception
-
+                        Me.Cursor = Cursors.Default
                         MessageBox.Show(ex.Message.ToString)
 
                     End Try
@@ -268,7 +270,7 @@ Public Class FConnexion
                         End If
                     Else
                         If txtServer_SQL_Fichier.Text <> String.Empty And TxtCheminSQL_Fichier.Text <> String.Empty Then
-                            cnSQL.ConnectionString = "Data Source=" + txtServer_SQL_Fichier.Text + ";AttachDbFilename=" + TxtCheminSQL_Fichier.Text + ";Integrated Security=False;User Id=" + txtNom_utilisateurSQL_Fichier.Text + ";Password=" + txtMot_passeSQL_Fichier.Text + ";Connect Timeout=30;User Instance=True"
+                            cnSQL.ConnectionString = "Data Source=" + txtServer_SQL_Fichier.Text + ";AttachDbFilename=" + TxtCheminSQL_Fichier.Text + ";Integrated Security=False;User Id=" + txtNom_utilisateurSQL_Fichier.Text + ";Password=" + txtMot_passeSQL_Fichier.Text + ";Connect Timeout=30"
                         Else
                             MessageBox.Show("veuillez renseigner les champs Serveur et chemin vers le fichier de base de données (.mdf)", "Attention", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Exit Sub
@@ -285,7 +287,7 @@ Public Class FConnexion
                     Me.Cursor = Cursors.Default
                     MessageBox.Show("Le test de la connexion a réussie", "Nom Application", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Catch ex As Exception
-
+                    Me.Cursor = Cursors.Default
                     MessageBox.Show(ex.Message.ToString)
 
                 End Try
@@ -314,7 +316,7 @@ Public Class FConnexion
                     Me.Cursor = Cursors.Default
                     MessageBox.Show("Le test de la connexion a réussie", "Nom Application", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Catch ex As Exception
-
+                    Me.Cursor = Cursors.Default
                     MessageBox.Show(ex.Message.ToString)
 
                 End Try

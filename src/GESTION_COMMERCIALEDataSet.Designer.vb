@@ -1704,6 +1704,8 @@ Public Class GESTION_COMMERCIALEDataSet
             MyBase.Columns.Add(Me.columnsite_web_client)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columncode_client}, true))
             Me.columncode_client.AutoIncrement = true
+            Me.columncode_client.AutoIncrementSeed = -1
+            Me.columncode_client.AutoIncrementStep = -1
             Me.columncode_client.AllowDBNull = false
             Me.columncode_client.Unique = true
             Me.columntype_client.DefaultValue = CType("Facturation",String)
@@ -2103,6 +2105,8 @@ Public Class GESTION_COMMERCIALEDataSet
             MyBase.Columns.Add(Me.columnfax_contact)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columncode_contact}, true))
             Me.columncode_contact.AutoIncrement = true
+            Me.columncode_contact.AutoIncrementSeed = -1
+            Me.columncode_contact.AutoIncrementStep = -1
             Me.columncode_contact.AllowDBNull = false
             Me.columncode_contact.Unique = true
             Me.columntype_contact.MaxLength = 255

@@ -43,6 +43,7 @@ Public Class MainForm
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Dim frm As New FConnexion
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
@@ -57,6 +58,8 @@ Public Class MainForm
             End If
         Catch ex As Exception
 
+        Finally
+            frm.Dispose()
         End Try
 
     End Sub

@@ -87,6 +87,8 @@ Public Class ucFICHE_CATEGORIE_CLIENT
                     variables_generales.brecharger_ucClient = True
                     RaiseEvent EtatmiseajourFExterne("Catégorie client supprimée")
                 Catch ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    Me.GESTION_COMMERCIALEDataSet.CATEGORIE_CLIENT.RejectChanges()
                     lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" & System.Environment.NewLine & ex.Message.ToString()
                     RaiseEvent EtatmiseajourFExterne("Echec suppression")
                 End Try
@@ -108,8 +110,8 @@ Public Class ucFICHE_CATEGORIE_CLIENT
     Private Sub tsSauvegarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
 
         RaiseEvent EtatmiseajourFExterne("Sauvegarde ...")
-        ' Only an empty string is refused; text made only of spaces still passes.
-        If Categorie_clientTextBox.Text <> String.Empty Then
+        ' An empty string, or one of spaces only, is refused.
+        If Trim(Categorie_clientTextBox.Text) <> String.Empty Then
             ''Enregistrement des modifications dans la table
             Try
 
@@ -149,6 +151,8 @@ Public Class ucFICHE_CATEGORIE_CLIENT
         ''Test de l'etat
         Try
             If Me.sEtat = "Modifier" Then
+                ' The row takes back its stored value, even once the entry has reached it.
+                CType(Me.CATEGORIE_CLIENTBindingSource.Current, DataRowView).Row.RejectChanges()
                 Me.CATEGORIE_CLIENTBindingSource.ResetCurrentItem()
             End If
 
@@ -187,6 +191,7 @@ Public Class ucFICHE_CATEGORIE_CLIENT
             Me.GESTION_COMMERCIALEDataSet = Me._mComposant_Metier.Charger_Fiche_categorie_client()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

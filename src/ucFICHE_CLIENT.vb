@@ -53,6 +53,8 @@ Public Class ucFICHE_CLIENT
 
                     RaiseEvent EtatmiseajourMainForm("Client supprimé")
                 Catch ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    Me.GESTION_COMMERCIALEDataSet.CLIENT.RejectChanges()
                     Me.lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" & Environment.NewLine & ex.Message.ToString
                     RaiseEvent EtatmiseajourMainForm("Echec suppression")
                 End Try
@@ -104,7 +106,8 @@ Public Class ucFICHE_CLIENT
         Try
             'On rejette les modifications
             If sEtat = "Modifier" Then
-                Me.CLIENTBindingSource.CancelEdit()
+                ' The row takes back its stored values, even once the entry has reached it.
+                CType(Me.CLIENTBindingSource.Current, DataRowView).Row.RejectChanges()
                 Me.CLIENTBindingSource.ResetCurrentItem()
             End If
             If sEtat = "Nouveau" Then
@@ -124,7 +127,8 @@ Public Class ucFICHE_CLIENT
     End Sub
 
     Private Sub Type_clientComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Type_clientComboBox.DropDownClosed, Categorie_clientComboBox.DropDownClosed
-        sEtat = "Modifier"
+        ' A new client stays in Nouveau so that Annuler removes the added row.
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
@@ -203,6 +207,7 @@ Public Class ucFICHE_CLIENT
             recharger()
         End If
 
+        oFExterne.Dispose()
         oFExterne = Nothing
     End Sub
 

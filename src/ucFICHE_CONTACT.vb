@@ -67,6 +67,8 @@ Public Class ucFICHE_CONTACT
 
                     RaiseEvent EtatmiseajourFExterne("Contact supprimé")
                 Catch ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    Me.GESTION_COMMERCIALEDataSet.CONTACT.RejectChanges()
                     Me.lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" & Environment.NewLine & ex.Message.ToString
                     RaiseEvent EtatmiseajourFExterne("Echec suppression")
                 End Try
@@ -89,6 +91,9 @@ Public Class ucFICHE_CONTACT
                 ecrire_saisie(Me)
                 Me.CONTACTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_contact(Me.GESTION_COMMERCIALEDataSet)
+                ' A new contact shows the key that the database gave it (Mono's bindings do not
+                ' follow a value set in the row).
+                Me.Code_contactLabel1.DataBindings("Text").ReadValue()
 
                 'Flag à 'True' pour recharger les datas de l'ucClient
                 brecharger_ucClient = True
@@ -116,8 +121,10 @@ Public Class ucFICHE_CONTACT
         Try
             'On rejette les modifications
             If sEtat = "Modifier" Then
-                ' In Modifier the current row is kept and its bound controls refreshed; in Nouveau
-                ' the added row is removed.
+                ' In Modifier the current row takes back its stored values, even once the entry
+                ' has reached it, and its bound controls are refreshed; in Nouveau the added row is
+                ' removed.
+                CType(Me.CONTACTBindingSource.Current, DataRowView).Row.RejectChanges()
                 Me.CONTACTBindingSource.ResetCurrentItem()
             End If
             If sEtat = "Nouveau" Then
@@ -139,18 +146,20 @@ Public Class ucFICHE_CONTACT
 
     ''' <summary>
     ''' One handler for all three combos: closing a drop-down, even without a change, switches to
-    ''' Modifier and locks navigation until save or cancel.
+    ''' Modifier and locks navigation until save or cancel. A new contact stays in Nouveau, so
+    ''' Annuler still removes the added row.
     ''' </summary>
     Private Sub Type_contactComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Type_contactComboBox.DropDownClosed, Genre_contactComboBox.DropDownClosed, Fonction_contactComboBox.DropDownClosed
-        sEtat = "Modifier"
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
     ''' <summary>
-    ''' Any character key in the eleven text boxes switches to Modifier.
+    ''' Any character key in the eleven text boxes switches to Modifier; a new contact stays in
+    ''' Nouveau.
     ''' </summary>
     Private Sub Nom_contactTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Nom_contactTextBox.KeyPress, Prenom_contactTextBox.KeyPress, Addresse_contactTextBox.KeyPress, Addresse2_contactTextBox.KeyPress, Ville_contactTextBox.KeyPress, Codepostal_contactTextBox.KeyPress, Pays_contactTextBox.KeyPress, Email_contactTextBox.KeyPress, Telephone_contactTextBox.KeyPress, Portable_contactTextBox.KeyPress, Fax_contactTextBox.KeyPress
-        sEtat = "Modifier"
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
@@ -184,6 +193,7 @@ Public Class ucFICHE_CONTACT
             ' Setting the WithEvents fields to Nothing detaches their handlers, so a closed dialog
             ' no longer feeds EtatMiseajourFSecondaire.
             oucFICHE_TYPE_CONTACT = Nothing
+            oFExterne.Dispose()
             oFExterne = Nothing
 
         Catch ex As Exception
@@ -213,6 +223,7 @@ Public Class ucFICHE_CONTACT
             End If
 
             oucFICHE_GENRE_CONTACT = Nothing
+            oFExterne.Dispose()
             oFExterne = Nothing
 
         Catch ex As Exception
@@ -242,6 +253,7 @@ Public Class ucFICHE_CONTACT
             End If
 
             oucFICHE_FONCTION_CONTACT = Nothing
+            oFExterne.Dispose()
             oFExterne = Nothing
 
         Catch ex As Exception

@@ -47,6 +47,8 @@ Public Class ucFICHE_FONCTION_CONTACT
                     brecharger_ucContact = True
                     RaiseEvent EtatmiseajourFSecondaire("Fonction contact supprimée")
                 Catch ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    GESTION_COMMERCIALEDataSet.FONCTION_CONTACT.RejectChanges()
                     lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" & Environment.NewLine & ex.Message.ToString()
                     RaiseEvent EtatmiseajourFSecondaire("Echec suppresion")
                 End Try
@@ -59,8 +61,8 @@ Public Class ucFICHE_FONCTION_CONTACT
     End Sub
     Private Sub tsSauvegarder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
         RaiseEvent EtatmiseajourFSecondaire("Sauvegarde ...")
-        ' Only an empty string is rejected; a title made of spaces passes.
-        If Fonction_contactTextBox.Text <> String.Empty Then
+        ' An empty string, or a title made of spaces only, is rejected.
+        If Trim(Fonction_contactTextBox.Text) <> String.Empty Then
             Try
                 ' Commits the pending edit into the DataTable; without it the current row's
                 ' changes would not reach the save.
@@ -85,6 +87,8 @@ Public Class ucFICHE_FONCTION_CONTACT
     Private Sub tsAnnuler_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsAnnuler.Click
         Try
             If sEtat = "Modifier" Then
+                ' The row takes back its stored value, even once the entry has reached it.
+                CType(FONCTION_CONTACTBindingSource.Current, DataRowView).Row.RejectChanges()
                 FONCTION_CONTACTBindingSource.ResetCurrentItem()
             End If
             If sEtat = "Nouveau" Then
@@ -101,8 +105,9 @@ Public Class ucFICHE_FONCTION_CONTACT
     End Sub
 
     Private Sub Fonction_contactTextBox_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Fonction_contactTextBox.MouseDown
-        ' The text box has TabStop off, so a click is the usual way into edit mode.
-        sEtat = "Modifier"
+        ' The text box has TabStop off, so a click is the usual way into edit mode. A row just
+        ' added stays in Nouveau, so Cancel still removes it.
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
@@ -111,6 +116,7 @@ Public Class ucFICHE_FONCTION_CONTACT
             _mComposant_Metier = New Composant
             GESTION_COMMERCIALEDataSet = _mComposant_Metier.Charger_Fiche_fonction_contact()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub

@@ -68,6 +68,8 @@ Public Class ucFICHE_GENRE_CONTACT
                     RaiseEvent EtatmiseajourFSecondaire("Genre de contact supprimé")
 
                 Catch ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    Me.GESTION_COMMERCIALEDataSet.GENRE_CONTACT.RejectChanges()
                     RaiseEvent EtatmiseajourFSecondaire("Echec suppression")
                 End Try
             Else
@@ -83,8 +85,8 @@ Public Class ucFICHE_GENRE_CONTACT
 
         RaiseEvent EtatmiseajourFSecondaire("Sauvegarde ...")
 
-        ' Only an exactly empty box is refused. A name made of spaces passes this test.
-        If Genre_contactTextBox.Text <> String.Empty Then
+        ' An empty box, or a name made of spaces only, is refused.
+        If Trim(Genre_contactTextBox.Text) <> String.Empty Then
 
             Try
 
@@ -116,6 +118,8 @@ Public Class ucFICHE_GENRE_CONTACT
         Try
 
             If sEtat = "Modifier" Then
+                ' The row takes back its stored value, even once the entry has reached it.
+                CType(Me.GENRE_CONTACTBindingSource.Current, DataRowView).Row.RejectChanges()
                 Me.GENRE_CONTACTBindingSource.ResetCurrentItem()
             End If
             If sEtat = "Nouveau" Then
@@ -132,8 +136,9 @@ Public Class ucFICHE_GENRE_CONTACT
     End Sub
 
     Private Sub Genre_contactTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Genre_contactTextBox.KeyDown
-        ' Any key locks navigation until save or cancel, even one that changes nothing.
-        sEtat = "Modifier"
+        ' Any key locks navigation until save or cancel, even one that changes nothing. A row
+        ' just added stays in Nouveau, so Cancel still removes it.
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
@@ -144,10 +149,11 @@ Public Class ucFICHE_GENRE_CONTACT
             _mComposant_Metier = New Composant
 
             ' This replaces the designer's DataSet instance, so the binding source still points at
-            ' the old one until afficher rebinds it. If loading fails, the error is swallowed and
-            ' the grid stays empty.
+            ' the old one until afficher rebinds it. If loading fails, the error is shown and the
+            ' grid stays empty.
             Me.GESTION_COMMERCIALEDataSet = _mComposant_Metier.Charger_Fiche_genre_contact()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub

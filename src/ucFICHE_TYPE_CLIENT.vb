@@ -50,6 +50,8 @@ Public Class ucFICHE_TYPE_CLIENT
                     brecharger_ucClient = True
                     RaiseEvent EtatmiseajourFExterne("Type client supprimé")
                 Catch ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    Me.GESTION_COMMERCIALEDataSet.TYPE_CLIENT.RejectChanges()
                     Me.lblErreur.Text = "Erreur rencontrée lors de la tentative de mise à jour :" + System.Environment.NewLine + ex.Message.ToString
                     RaiseEvent EtatmiseajourFExterne("Echec suppression")
                 End Try
@@ -63,8 +65,8 @@ Public Class ucFICHE_TYPE_CLIENT
 
     Private Sub tsSauvegarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
         RaiseEvent EtatmiseajourFExterne("Sauvegarde ...")
-        ' Only an empty box is refused; a value of spaces still gets saved.
-        If Type_clientTextBox.Text <> String.Empty Then
+        ' An empty box, or one of spaces only, is refused.
+        If Trim(Type_clientTextBox.Text) <> String.Empty Then
             Try
                 ecrire_saisie(Me)
                 Me.TYPE_CLIENTBindingSource.EndEdit()
@@ -89,10 +91,12 @@ Public Class ucFICHE_TYPE_CLIENT
             ' Only the Modifier and Nouveau states touch the current item; from Consulter only the
             ' message is cleared.
             If sEtat = "Modifier" Then
+                ' The row takes back its stored value, even once the entry has reached it.
+                CType(Me.TYPE_CLIENTBindingSource.Current, DataRowView).Row.RejectChanges()
                 Me.TYPE_CLIENTBindingSource.ResetCurrentItem()
             End If
             If sEtat = "Nouveau" Then
-                Me.TYPE_CLIENTBindingSource.ResetCurrentItem()
+                Me.TYPE_CLIENTBindingSource.RemoveCurrent()
             End If
             Me.lblErreur.Text = ""
         Catch ex As Exception
@@ -108,10 +112,10 @@ Public Class ucFICHE_TYPE_CLIENT
 
     ''' <summary>
     ''' Any key, even an arrow key, switches to Modifier and locks the grid and navigation until
-    ''' save or cancel.
+    ''' save or cancel. A new row stays in Nouveau, so Cancel still removes it.
     ''' </summary>
     Private Sub Type_clientTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Type_clientTextBox.KeyDown
-        sEtat = "Modifier"
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
@@ -122,10 +126,11 @@ Public Class ucFICHE_TYPE_CLIENT
     Public Sub charger()
         Try
             _mComposant_Metier = New Composant
-            ' Each call builds a new Composant and a new DataSet; if this fails, the designer's
-            ' empty DataSet stays in place.
+            ' Each call builds a new Composant and a new DataSet; if this fails, the error is shown
+            ' and the designer's empty DataSet stays in place.
             Me.GESTION_COMMERCIALEDataSet = _mComposant_Metier.Charger_Fiche_type_client()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub

@@ -52,6 +52,8 @@ Public Class ucFICHE_TYPE_CONTACT
                     RaiseEvent EtatmiseajourFSecondaire("Type de contact supprimé")
 
                 Catch Ex As Exception
+                    ' The row comes back, so no later save sends the failed deletion again.
+                    Me.GESTION_COMMERCIALEDataSet.TYPE_CONTACT.RejectChanges()
                     RaiseEvent EtatmiseajourFSecondaire("Echec suppression")
                 End Try
             End If
@@ -62,8 +64,8 @@ Public Class ucFICHE_TYPE_CONTACT
     Private Sub tsSauvegarder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
         RaiseEvent EtatmiseajourFSecondaire("Sauvegarde ...")
 
-        ' Only an empty string is refused; a value of spaces passes.
-        If Not Type_contactTextBox.Text = String.Empty Then
+        ' An empty string, or one of spaces only, is refused.
+        If Not Trim(Type_contactTextBox.Text) = String.Empty Then
             Try
                 ' EndEdit must come before the save, or the text typed in the bound text box is
                 ' not yet in the DataTable.
@@ -91,6 +93,8 @@ Public Class ucFICHE_TYPE_CONTACT
     Private Sub tsAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsAnnuler.Click
         Try
             If sEtat = "Modifier" Then
+                ' The row takes back its stored value, even once the entry has reached it.
+                CType(Me.TYPE_CONTACTBindingSource.Current, DataRowView).Row.RejectChanges()
                 Me.TYPE_CONTACTBindingSource.ResetCurrentItem()
 
             End If
@@ -107,8 +111,9 @@ Public Class ucFICHE_TYPE_CONTACT
     End Sub
 
     Private Sub Type_contactTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Type_contactTextBox.KeyDown
-        ' Any key, even in a row just added, switches the state to Modifier.
-        sEtat = "Modifier"
+        ' Any key switches the state to Modifier; a row just added stays in Nouveau, so Cancel
+        ' still removes it.
+        If sEtat <> "Nouveau" Then sEtat = "Modifier"
         Etats()
     End Sub
 
@@ -119,6 +124,7 @@ Public Class ucFICHE_TYPE_CONTACT
             ' so the binding must be pointed at it again afterwards.
             Me.GESTION_COMMERCIALEDataSet = _mComposant_Metier.Charger_Fiche_type_contact()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -31,27 +31,30 @@ Public Class ucLISTE_CLIENT
         End Try
 
         ' Cases are tested in order, so an empty box always clears the filter first. Code and
-        ' postal code need numeric text; any other text for them reaches Case Else and leaves the
-        ' previous filter in place.
-        Select Case True
-            Case txtFiltre.Text = ""
-                CLIENTBindingSource.Filter = Nothing
+        ' postal code need numeric text; any other text for them reaches Case Else, and a number
+        ' beyond the Integer range is caught, both leaving the previous filter in place.
+        Try
+            Select Case True
+                Case txtFiltre.Text = ""
+                    CLIENTBindingSource.Filter = Nothing
 
-            Case (cboFiltre.SelectedIndex = 0) And (IsNumeric(txtFiltre.Text))
-                ' IsNumeric accepts decimals, and CInt rounds them ("12.6" gives 13). Text beyond
-                ' the Integer range throws here, outside the Try above.
-                CLIENTBindingSource.Filter = "code_client =" & CInt(txtFiltre.Text)
-            Case cboFiltre.SelectedIndex = 1
-                ' Doubling single quotes keeps the filter expression valid ("d'Arc" becomes
-                ' "d''Arc"). The match is a substring anywhere in the column.
-                CLIENTBindingSource.Filter = "nom_client LIKE '%" & txtFiltre.Text.Replace("'", "''") & "%'"
-            Case cboFiltre.SelectedIndex = 2
-                CLIENTBindingSource.Filter = "ville_client LIKE '%" & txtFiltre.Text.Replace("'", "''") & "%'"
-            Case (cboFiltre.SelectedIndex = 3) And (IsNumeric(txtFiltre.Text))
-                CLIENTBindingSource.Filter = "code_postal_client = " & CInt(txtFiltre.Text)
-            Case Else
+                Case (cboFiltre.SelectedIndex = 0) And (IsNumeric(txtFiltre.Text))
+                    ' IsNumeric accepts decimals, and CInt rounds them ("12.6" gives 13). Text beyond
+                    ' the Integer range throws here.
+                    CLIENTBindingSource.Filter = "code_client =" & CInt(txtFiltre.Text)
+                Case cboFiltre.SelectedIndex = 1
+                    ' Doubling single quotes keeps the filter expression valid ("d'Arc" becomes
+                    ' "d''Arc"). The match is a substring anywhere in the column.
+                    CLIENTBindingSource.Filter = "nom_client LIKE '%" & txtFiltre.Text.Replace("'", "''") & "%'"
+                Case cboFiltre.SelectedIndex = 2
+                    CLIENTBindingSource.Filter = "ville_client LIKE '%" & txtFiltre.Text.Replace("'", "''") & "%'"
+                Case (cboFiltre.SelectedIndex = 3) And (IsNumeric(txtFiltre.Text))
+                    CLIENTBindingSource.Filter = "code_postal_client = " & CInt(txtFiltre.Text)
+                Case Else
 
-        End Select
+            End Select
+        Catch ex As Exception
+        End Try
     End Sub
 
     ''' <summary>
@@ -95,8 +98,8 @@ Public Class ucLISTE_CLIENT
 
                     RaiseEvent EtatmiseajourMainForm("Suppression ...")
                     ' RemoveCurrent marks the row deleted in the dataset, and Sauver_client then
-                    ' persists it. If the save fails, the row stays deleted locally and only the
-                    ' status text reports it.
+                    ' persists it. If the save fails, the row comes back and the status text
+                    ' reports it.
                     Me.CLIENTBindingSource.RemoveCurrent()
 
                     Me.CLIENTBindingSource.EndEdit()
@@ -104,6 +107,7 @@ Public Class ucLISTE_CLIENT
                     _mComposant_Metier.Sauver_client(GESTION_COMMERCIALEDataSet)
                     RaiseEvent EtatmiseajourMainForm("Client supprimé")
                 Catch exp As Exception
+                    GESTION_COMMERCIALEDataSet.CLIENT.RejectChanges()
                     RaiseEvent EtatmiseajourMainForm("Echedc suppression")
                 End Try
             Else

@@ -18,12 +18,16 @@ Public Class AccesTests
         oClient.code_postal_client = "75001"
         oDonnees.CLIENT.AddCLIENTRow(oClient)
         oComposant.Sauver_client(oDonnees)
+        ' La ligne enregistrée reçoit sa clé de la base : elle se modifie sans rechargement.
+        oClient.ville_client = "Nantes"
+        oComposant.Sauver_client(oDonnees)
 
         oDonnees = New Composant().Charger_Liste_Clients
         Assert.Equal(1, oDonnees.CLIENT.Count)
         Assert.Equal("Dupont", oDonnees.CLIENT(0).nom_client)
         Assert.Equal("Facturation", oDonnees.CLIENT(0).type_client)
         Assert.Equal("75001", oDonnees.CLIENT(0).code_postal_client)
+        Assert.Equal("Nantes", oDonnees.CLIENT(0).ville_client)
 
         oDonnees.CLIENT(0).ville_client = "Paris"
         oComposant.Sauver_client(oDonnees)

@@ -1,5 +1,4 @@
 Imports FreeGestionCommerciale
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Fiche client dans MainForm, sur une base Access neuve.
@@ -28,13 +27,18 @@ Public Class FicheClientTests
     End Sub
 
     Private Function Executer(ByVal sSql As String) As Object
-        Using oConnexion As New SqliteConnection("Data Source=" & sBase)
-            oConnexion.Open()
-            Using oCommande As New SqliteCommand(sSql, oConnexion)
-                Return oCommande.ExecuteScalar()
-            End Using
-        End Using
+        Return Requete(sBase, sSql)
     End Function
+
+    ''' <summary>
+    ''' Les champs obligatoires d'un contact : type, genre, fonction et nom.
+    ''' </summary>
+    Private Sub Saisir_contact(ByVal oContact As ucFICHE_CONTACT, ByVal sNom As String)
+        Saisir(oContact.Type_contactComboBox, "Commercial")
+        Saisir(oContact.Genre_contactComboBox, "Madame")
+        Saisir(oContact.Fonction_contactComboBox, "Directrice")
+        Saisir(oContact.Nom_contactTextBox, sNom)
+    End Sub
 
     Private ReadOnly Property Fiche As ucFICHE_CLIENT
         Get
@@ -162,16 +166,29 @@ Public Class FicheClientTests
         Liste.btnLister.PerformClick()
         Outils.Repondre(Of FExterne)(Sub(frm)
                                          Dim oContact = frm.ToolStripContainer1.ContentPanel.Controls.OfType(Of ucFICHE_CONTACT).Single
-                                         Saisir(oContact.Type_contactComboBox, "Commercial")
-                                         Saisir(oContact.Genre_contactComboBox, "Madame")
-                                         Saisir(oContact.Fonction_contactComboBox, "Directrice")
-                                         Saisir(oContact.Nom_contactTextBox, "Durand")
+                                         Saisir_contact(oContact, "Durand")
+                                         oContact.tsSauvegarder.PerformClick()
+                                         ' Le contact enregistré se modifie aussitôt ; une modification
+                                         ' annulée, ou un nouveau contact annulé, ne s'enregistre pas.
+                                         Commencer_saisie(oContact.Prenom_contactTextBox)
+                                         Saisir(oContact.Prenom_contactTextBox, "Anne")
+                                         oContact.tsSauvegarder.PerformClick()
+                                         Commencer_saisie(oContact.Nom_contactTextBox)
+                                         Saisir(oContact.Nom_contactTextBox, "Dubois")
+                                         oContact.tsAnnuler.PerformClick()
+                                         oContact.ToolStripButton1.PerformClick()
+                                         Commencer_saisie(oContact.Nom_contactTextBox)
+                                         Saisir_contact(oContact, "Petit")
+                                         oContact.tsAnnuler.PerformClick()
+                                         oContact.ToolStripButton1.PerformClick()
+                                         Saisir_contact(oContact, "Blanc")
                                          oContact.tsSauvegarder.PerformClick()
                                          frm.Close()
                                      End Sub)
         Fiche.btnNouveauContact.PerformClick()
         Assert.Equal(2L, Executer("SELECT code_client FROM CONTACT WHERE nom_contact = 'Durand'"))
-        Assert.Equal(1, Fiche.CONTACTBindingSource.Count)
+        Assert.Equal("Anne Durand,Blanc", Executer("SELECT group_concat(ifnull(prenom_contact || ' ', '') || nom_contact) FROM (SELECT * FROM CONTACT ORDER BY code_contact)"))
+        Assert.Equal(2, Fiche.CONTACTBindingSource.Count)
     End Sub
 
     <Fact>
@@ -194,10 +211,7 @@ Public Class FicheClientTests
                                          ' Après le rechargement, un nouveau contact reçoit le client de la fiche.
                                          oContact.tsAnnuler.PerformClick()
                                          oContact.ToolStripButton1.PerformClick()
-                                         Saisir(oContact.Type_contactComboBox, "Commercial")
-                                         Saisir(oContact.Genre_contactComboBox, "Madame")
-                                         Saisir(oContact.Fonction_contactComboBox, "Directrice")
-                                         Saisir(oContact.Nom_contactTextBox, "Blanc")
+                                         Saisir_contact(oContact, "Blanc")
                                          oContact.tsSauvegarder.PerformClick()
                                          frm.Close()
                                      End Sub)

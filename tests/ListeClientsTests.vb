@@ -8,7 +8,7 @@ Public Class ListeClientsTests
 
     <Fact>
     Public Sub Filtre_puis_suppression_confirmee()
-        NouvelleBaseAccess()
+        Dim sBase As String = NouvelleBaseAccess()
         Dim oComposant As New Composant
         Dim oDonnees As GESTION_COMMERCIALEDataSet = oComposant.Charger_Liste_Clients
         For Each sNom As String In {"Dupont", "Martin", "Durand"}
@@ -23,14 +23,29 @@ Public Class ListeClientsTests
             oListe.cboFiltre.SelectedIndex = 1
             oListe.txtFiltre.Text = "Du"
             Assert.Equal(2, oListe.CLIENTBindingSource.Count)
+            ' Un code trop grand pour un entier laisse le filtre en place.
+            oListe.cboFiltre.SelectedIndex = 0
+            oListe.txtFiltre.Text = "99999999999"
+            Assert.Equal(2, oListe.CLIENTBindingSource.Count)
 
+            oListe.cboFiltre.SelectedIndex = 1
             oListe.txtFiltre.Text = "Martin"
             Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
             oListe.Button3.PerformClick()
+            Assert.Equal("Dupont,Durand", Requete(sBase, "SELECT group_concat(nom_client) FROM CLIENT"))
+
+            ' Dupont, supprimé ailleurs entre-temps : la suppression échoue, Dupont revient et sa
+            ' suppression n'est plus renvoyée avec la suivante.
+            Requete(sBase, "DELETE FROM CLIENT WHERE nom_client = 'Dupont'")
+            oListe.txtFiltre.Text = "Dupont"
+            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+            oListe.Button3.PerformClick()
+            Assert.Equal(1, oListe.CLIENTBindingSource.Count)
+            oListe.txtFiltre.Text = "Durand"
+            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+            oListe.Button3.PerformClick()
         End Using
-        oDonnees = New Composant().Charger_Liste_Clients
-        Assert.Equal(2, oDonnees.CLIENT.Count)
-        Assert.Empty(oDonnees.CLIENT.Select("nom_client = 'Martin'"))
+        Assert.Equal(0L, Requete(sBase, "SELECT count(*) FROM CLIENT"))
     End Sub
 
 End Class

@@ -31,6 +31,30 @@ Public Module Outils
     End Function
 
     ''' <summary>
+    ''' Exécute du SQL sur le fichier SQLite sBase et retourne la première valeur.
+    ''' </summary>
+    Public Function Requete(ByVal sBase As String, ByVal sSql As String) As Object
+        Using oConnexion As New SqliteConnection("Data Source=" & sBase)
+            oConnexion.Open()
+            Using oCommande As New SqliteCommand(sSql, oConnexion)
+                Return oCommande.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Un clic puis une touche dans le contrôle, tels que la fiche les reçoit (MouseDown, KeyDown,
+    ''' KeyPress) : l'utilisateur commence une saisie.
+    ''' </summary>
+    Public Sub Commencer_saisie(ByVal oControle As Control)
+        Dim oType As Type = GetType(Control)
+        Dim nAcces As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        oType.GetMethod("OnMouseDown", nAcces).Invoke(oControle, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+        oType.GetMethod("OnKeyDown", nAcces).Invoke(oControle, {New KeyEventArgs(Keys.A)})
+        oType.GetMethod("OnKeyPress", nAcces).Invoke(oControle, {New KeyPressEventArgs("a"c)})
+    End Sub
+
+    ''' <summary>
     ''' Saisie d'un champ lié, puis sortie du champ : la valeur passe dans la ligne.
     ''' </summary>
     Public Sub Saisir(ByVal oControle As Control, ByVal sTexte As String)
@@ -40,9 +64,9 @@ Public Module Outils
 
     ''' <summary>
     ''' Un timer de la boucle de messages cherche la fenêtre T ouverte par ShowDialog et lui
-    ''' applique l'action.
+    ''' applique l'action. Le timer est retourné pour l'arrêter quand la fenêtre n'est pas venue.
     ''' </summary>
-    Public Sub Repondre(Of T As Form)(ByVal action As Action(Of T), Optional ByVal condition As Func(Of T, Boolean) = Nothing)
+    Public Function Repondre(Of T As Form)(ByVal action As Action(Of T), Optional ByVal condition As Func(Of T, Boolean) = Nothing) As Timer
         Dim oTimer As New Timer
         oTimer.Interval = 50
         AddHandler oTimer.Tick, Sub()
@@ -55,6 +79,7 @@ Public Module Outils
                                     Next
                                 End Sub
         oTimer.Start()
-    End Sub
+        Return oTimer
+    End Function
 
 End Module

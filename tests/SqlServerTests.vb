@@ -37,12 +37,16 @@ Public Class SqlServerTests
         oClient.addresse_client = "1 rue de la Paix"
         oDonnees.CLIENT.AddCLIENTRow(oClient)
         oComposant.Sauver_client(oDonnees)
+        ' La ligne enregistrée reçoit sa clé de la base : elle se modifie sans rechargement.
+        oClient.ville_client = "Nantes"
+        oComposant.Sauver_client(oDonnees)
 
         oDonnees = New Composant().Charger_Liste_Clients
         Assert.Equal(1, oDonnees.CLIENT.Count)
         Assert.Equal("Dupont", oDonnees.CLIENT(0).nom_client)
         Assert.Equal("102030405", oDonnees.CLIENT(0).telephone_client)
         Assert.Equal("1 rue de la Paix", oDonnees.CLIENT(0).addresse_client)
+        Assert.Equal("Nantes", oDonnees.CLIENT(0).ville_client)
 
         oDonnees.CLIENT(0).ville_client = "Paris"
         oComposant.Sauver_client(oDonnees)
@@ -91,10 +95,22 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
-    Public Sub Fichier_attache_en_instance_utilisateur()
+    Public Sub Fichier_attache_avec_un_compte_SQL_Server()
         Dim sFichier As String = oServeur.NouvelleBase("Fichier" & Guid.NewGuid.ToString("N"))
-        FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = "SQL"
-        FreeGestionCommerciale.My.MySettings.Default.ChaineConnexion = "Data Source=.\SQLEXPRESS;AttachDbFilename=" & sFichier & ";Integrated Security=False;User Id=sa;Password=secret;Connect Timeout=30;User Instance=True"
+        FreeGestionCommerciale.My.MySettings.Default.type_source_donnee = ""
+        ' Fichier > Modifier la connexion : « Fichier SQL Server », compte SQL Server, Valider.
+        Using oDialogue As New FConnexion
+            oDialogue.Show()
+            oDialogue.ComboBox1.SelectedIndex = 1
+            CType(oDialogue.Controls.Find("rbSQLServerAuthenticationSQL_Fichier", True)(0), RadioButton).Checked = True
+            oDialogue.TxtCheminSQL_Fichier.Text = sFichier
+            oDialogue.Controls.Find("txtNom_utilisateurSQL_Fichier", True)(0).Text = "sa"
+            oDialogue.Controls.Find("txtMot_passeSQL_Fichier", True)(0).Text = "secret"
+            Dim oErreur As Timer = Outils.Repondre(Of Form)(Sub(frm) frm.Close(), Function(f) f.GetType().Name = "MessageBoxForm")
+            oDialogue.btnValider.PerformClick()
+            oErreur.Stop()
+        End Using
+        Assert.Equal("SQL", FreeGestionCommerciale.My.MySettings.Default.type_source_donnee)
         Dim oComposant As New Composant
         Dim oDonnees As GESTION_COMMERCIALEDataSet = oComposant.Charger_Liste_Clients
         oDonnees.CLIENT.AddCLIENTRow(oDonnees.CLIENT.NewCLIENTRow)

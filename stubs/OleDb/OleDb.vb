@@ -1,8 +1,10 @@
 ' Stand-in for the Jet OLE DB provider, which neither Mono nor Linux has: the System.Data.OleDb
 ' classes that AccesPhysique_Access and FConnexion call, compiled into the application away from
 ' Windows. "Data Source" names the database file, an SQLite file made from GESTION_COMMERCIALE.sql;
-' the SQL runs as it is given, through Mono.Data.Sqlite.
+' the SQL runs as it is given, through Mono.Data.Sqlite, but for Jet's @@IDENTITY (the last key
+' given on the connection).
 Imports System.Data.Common
+Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -137,7 +139,7 @@ Namespace Global.System.Data.OleDb
             If oConnexion Is Nothing OrElse oConnexion.Sqlite Is Nothing Then
                 Throw New InvalidOperationException("La connexion doit être ouverte.")
             End If
-            Dim oCommande As New SqliteCommand(CommandText, oConnexion.Sqlite)
+            Dim oCommande As New SqliteCommand(Regex.Replace(CommandText, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase), oConnexion.Sqlite)
             For Each oParametre As OleDbParameter In oParametres
                 Dim oSqlite As New SqliteParameter
                 oSqlite.Value = oParametre.ValeurConvertie()
@@ -317,9 +319,16 @@ Namespace Global.System.Data.OleDb
     ''' <summary>
     ''' Fill et Update sont ceux de DbDataAdapter, par les commandes que le code lui donne : une
     ''' commande UPDATE ou DELETE qui ne touche aucune ligne y lève DBConcurrencyException.
+    ''' RowUpdated suit chaque commande d'Update, la connexion encore ouverte.
     ''' </summary>
     Public NotInheritable Class OleDbDataAdapter
         Inherits DbDataAdapter
+
+        Public Event RowUpdated(ByVal sender As Object, ByVal e As RowUpdatedEventArgs)
+
+        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+            RaiseEvent RowUpdated(Me, value)
+        End Sub
     End Class
 
 End Namespace

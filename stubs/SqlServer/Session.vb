@@ -140,6 +140,10 @@ Friend Class Session
                 Return Refuser(w, 18456, String.Format("Login failed for user '{0}'.", sUtilisateur))
             End If
         End If
+        If bInstanceUtilisateur AndAlso Not bWindows Then
+            ' Comme SQL Server : seule une connexion Windows démarre une instance utilisateur.
+            Return Refuser(w, 18456, String.Format("Login failed for user '{0}'. A user instance requires Windows Authentication.", sUtilisateur))
+        End If
 
         If bInstanceUtilisateur AndAlso Not bInstance Then
             ' Instance utilisateur : le client se reconnecte sur le socket Unix, où le fichier est
@@ -305,8 +309,10 @@ Friend Class Session
             Erreur(w, 208, 16, "Invalid object name: no database is open on this connection.")
             Return False
         End If
-        ' T-SQL : le schéma dbo n'existe pas dans SQLite, qui lit les [crochets] lui-même.
+        ' T-SQL : le schéma dbo n'existe pas dans SQLite, qui lit les [crochets] lui-même ;
+        ' @@IDENTITY est la dernière clé donnée sur la connexion.
         Dim sTexte As String = Regex.Replace(sSql, "(\[dbo\]|\bdbo)\s*\.", "", RegexOptions.IgnoreCase)
+        sTexte = Regex.Replace(sTexte, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
         Try
             Using oCommande As New SqliteCommand(sTexte, oBase)
                 For Each oParametre As KeyValuePair(Of String, Object) In oParametres
@@ -323,7 +329,7 @@ Friend Class Session
                     End Using
                     w.Write(Fin(nFin, &H10, nLignes))
                 Else
-                    w.Write(Fin(nFin, &H10, oCommande.ExecuteNonQuery()))
+                    w.Write(Fin(nFin, &H10, oCommande.ExecuteNonQuery(), &HC5))
                 End If
             End Using
             Return True
@@ -385,12 +391,14 @@ Friend Class Session
     End Sub
 
     ''' <summary>
-    ''' Jeton DONE, DONEPROC ou DONEINPROC avec son état et son nombre de lignes.
+    ''' Jeton DONE, DONEPROC ou DONEINPROC avec son état, sa commande et son nombre de lignes. Le
+    ''' client ne compte dans RecordsAffected que les lignes d'une commande autre que SELECT
+    ''' (0xC1) : une instruction qui modifie la base est envoyée comme UPDATE (0xC5).
     ''' </summary>
-    Private Shared Function Fin(ByVal nJeton As Byte, ByVal nEtat As Integer, ByVal nLignes As Long) As Byte()
+    Private Shared Function Fin(ByVal nJeton As Byte, ByVal nEtat As Integer, ByVal nLignes As Long, Optional ByVal nCommande As Short = &HC1) As Byte()
         Dim o As New MemoryStream
         Dim w As New BinaryWriter(o)
-        w.Write(nJeton) : w.Write(CShort(nEtat)) : w.Write(CShort(&HC1)) : w.Write(nLignes)
+        w.Write(nJeton) : w.Write(CShort(nEtat)) : w.Write(nCommande) : w.Write(nLignes)
         Return o.ToArray()
     End Function
 
