@@ -79,14 +79,9 @@ Public Class ucFICHE_CLIENT
                 Me.CLIENTBindingSource.EndEdit()
                 _mComposant_Metier.Sauver_client(Me.GESTION_COMMERCIALEDataSet)
 
-                ' The database numbers a new client: reload and go to the highest code.
-                Dim bNouveau As Boolean = (sEtat = "Nouveau")
+                ' A new client holds the code that the database gave it: reload and go back to it.
                 nCode_Client = Me.CLIENTBindingSource.Current("code_client")
                 recharger()
-                If bNouveau Then
-                    nCode_Client = Me.GESTION_COMMERCIALEDataSet.CLIENT.Compute("MAX(code_client)", "")
-                    selectionner_ligne()
-                End If
 
                 Me.lblErreur.Text = ""
                 RaiseEvent EtatmiseajourMainForm("Client enregistré avec succés")
