@@ -104,7 +104,7 @@ Public Class FicheClientTests
         oMainForm.ListeDesClientsToolStripMenuItem1.PerformClick()
         Liste.CLIENTDataGridView.CurrentCell = Liste.CLIENTDataGridView.Rows(1).Cells(0)
         Liste.btnLister.PerformClick()
-        Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+        Outils.Confirmer()
         Fiche.ToolStripButton2.PerformClick()
         Assert.Equal("Dupont", Executer("SELECT group_concat(nom_client) FROM CLIENT"))
     End Sub

@@ -30,7 +30,7 @@ Public Class ListeClientsTests
 
             oListe.cboFiltre.SelectedIndex = 1
             oListe.txtFiltre.Text = "Martin"
-            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+            Outils.Confirmer()
             oListe.Button3.PerformClick()
             Assert.Equal("Dupont,Durand", Requete(sBase, "SELECT group_concat(nom_client) FROM CLIENT"))
 
@@ -38,11 +38,11 @@ Public Class ListeClientsTests
             ' suppression n'est plus renvoyée avec la suivante.
             Requete(sBase, "DELETE FROM CLIENT WHERE nom_client = 'Dupont'")
             oListe.txtFiltre.Text = "Dupont"
-            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+            Outils.Confirmer()
             oListe.Button3.PerformClick()
             Assert.Equal(1, oListe.CLIENTBindingSource.Count)
             oListe.txtFiltre.Text = "Durand"
-            Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+            Outils.Confirmer()
             oListe.Button3.PerformClick()
         End Using
         Assert.Equal(0L, Requete(sBase, "SELECT count(*) FROM CLIENT"))

@@ -60,7 +60,7 @@ Public Class ListesDeValeursTests
                 ' A, supprimée ailleurs entre-temps : la suppression échoue et n'est plus renvoyée.
                 Requete(sBase, "DELETE FROM " & sTable & " WHERE " & sTable & " = 'A'")
                 oGrille.CurrentCell = oGrille.Rows(0).Cells(0)
-                Outils.Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+                Outils.Confirmer()
                 oOutils.Items("ToolStripButton2").PerformClick()
                 Assert.Equal(2, oGrille.Rows.Count)
                 oOutils.Items("ToolStripButton1").PerformClick()

@@ -63,6 +63,13 @@ Public Module Outils
     End Sub
 
     ''' <summary>
+    ''' La prochaine demande de confirmation reçoit OK.
+    ''' </summary>
+    Public Sub Confirmer()
+        Repondre(Of Form)(Sub(frm) CType(frm.AcceptButton, Button).PerformClick(), Function(f) f.Text = "Confirmation")
+    End Sub
+
+    ''' <summary>
     ''' Un timer de la boucle de messages cherche la fenêtre T ouverte par ShowDialog et lui
     ''' applique l'action. Le timer est retourné pour l'arrêter quand la fenêtre n'est pas venue.
     ''' </summary>
