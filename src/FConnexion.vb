@@ -55,12 +55,12 @@ Public Class FConnexion
     End Sub
 
     Private Sub btnParcourirAccess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParcourirAccess.Click
-        Dim parcouricAcess As OpenFileDialog = New OpenFileDialog()
+        Dim DialogueAccess As OpenFileDialog = New OpenFileDialog()
 
-        parcouricAcess.Filter = "Microsoft Office Access Databases(2002-2003 format) (*.mdb)|*.mdb"
+        DialogueAccess.Filter = "Microsoft Office Access Databases(2002-2003 format) (*.mdb)|*.mdb"
 
-        If (parcouricAcess.ShowDialog() = DialogResult.OK) Then
-            txtChemin_fichier_Access.Text = parcouricAcess.FileName
+        If (DialogueAccess.ShowDialog() = DialogResult.OK) Then
+            txtChemin_fichier_Access.Text = DialogueAccess.FileName
         Else
 
         End If
