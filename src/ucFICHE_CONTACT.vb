@@ -79,7 +79,7 @@ Public Class ucFICHE_CONTACT
         End Try
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
+    Private Sub tsSauvegarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSauvegarder.Click
         'Sauvegarder
         RaiseEvent EtatmiseajourFExterne("Sauvegarde ...")
 
