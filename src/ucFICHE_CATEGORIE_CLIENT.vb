@@ -64,14 +64,13 @@ Public Class ucFICHE_CATEGORIE_CLIENT
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
 
         Dim sMessage As String
-        Dim n_ref_cat_client As String
+        Dim sNom As String
         Try
             ' Cells(0) is the grid's only column, categorie_client. With no current row, the outer
             ' Catch swallows the error and nothing is deleted.
-            n_ref_cat_client = Trim(CATEGORIE_CLIENTDataGridView.CurrentRow.Cells(0).Value)
-            n_ref_cat_client = Trim(n_ref_cat_client)
+            sNom = Trim(CATEGORIE_CLIENTDataGridView.CurrentRow.Cells(0).Value)
 
-            sMessage = String.Format("Désirez-vous supprimer la catégorie client {0} ?", n_ref_cat_client)
+            sMessage = String.Format("Désirez-vous supprimer la catégorie client {0} ?", sNom)
 
             If MessageBox.Show(sMessage, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
                 Try

@@ -35,9 +35,8 @@ Public Class ucFICHE_FONCTION_CONTACT
         Try
             ' Cells(0) is the only grid column, bound to fonction_contact. With an empty grid
             ' CurrentRow is Nothing and the outer Try ends the click silently.
-            Dim sCode As String = Trim(FONCTION_CONTACTDataGridView.CurrentRow.Cells(0).Value)
-            sCode = Trim(sCode)
-            Dim sMsg As String = String.Format("Désirez-vous supprimer la fonction contact {0} ?", sCode)
+            Dim sNom As String = Trim(FONCTION_CONTACTDataGridView.CurrentRow.Cells(0).Value)
+            Dim sMsg As String = String.Format("Désirez-vous supprimer la fonction contact {0} ?", sNom)
             If MessageBox.Show(sMsg, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
                 Try
                     RaiseEvent EtatmiseajourFSecondaire("Suppression ...")

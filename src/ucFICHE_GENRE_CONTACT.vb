@@ -39,16 +39,14 @@ Public Class ucFICHE_GENRE_CONTACT
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Dim Msg As String
-        Dim TmpString As String
+        Dim sNom As String
         Try
 
             ' With an empty grid, CurrentRow is Nothing. The outer Try swallows the error, so the
             ' button does nothing.
-            TmpString = Trim(CStr(Me.GENRE_CONTACTDataGridView.CurrentRow.Cells(0).Value))
+            sNom = Trim(Me.GENRE_CONTACTDataGridView.CurrentRow.Cells(0).Value)
 
-            TmpString = Trim(TmpString)
-
-            Msg = String.Format("Désirez-vous supprimer le genre contact {0} ?", TmpString)
+            Msg = String.Format("Désirez-vous supprimer le genre contact {0} ?", sNom)
 
             If MessageBox.Show(Msg, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
 

@@ -35,8 +35,7 @@ Public Class ucFICHE_TYPE_CLIENT
             Dim sNom As String
             ' With no current row this throws and the outer Catch silently ends the click; nothing
             ' is deleted.
-            sNom = Trim(CStr(TYPE_CLIENTDataGridView.CurrentRow.Cells(0).Value))
-            sNom = Trim(sNom)
+            sNom = Trim(TYPE_CLIENTDataGridView.CurrentRow.Cells(0).Value)
 
             Dim sMessage As String = String.Format("Désirez-vous supprimer le type client {0} ?", sNom)
             If MessageBox.Show(sMessage, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then

@@ -35,7 +35,6 @@ Public Class ucFICHE_TYPE_CONTACT
             Dim sRef As String
             ' On an empty grid CurrentRow is Nothing, and the outer Catch ends the click silently.
             sRef = Trim(TYPE_CONTACTDataGridView.CurrentRow.Cells(0).Value)
-            sRef = Trim(sRef)
             Dim Question As String
             Question = String.Format("Désirez-vous supprimer le type contact {0} ?", sRef)
 
