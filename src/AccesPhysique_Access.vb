@@ -13,7 +13,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Fonction_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.FONCTION_CONTACTDataTable) Implements IDonnees.Charger_Fonction_Contact
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -30,7 +29,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Genre_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.GENRE_CONTACTDataTable) Implements IDonnees.Charger_Genre_Contact
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -46,7 +44,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Type_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.TYPE_CONTACTDataTable) Implements IDonnees.Charger_Type_Contact
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -59,7 +56,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.CONTACTDataTable) Implements IDonnees.Charger_Contact
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -72,7 +68,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Type_Client(ByVal Cible As GESTION_COMMERCIALEDataSet.TYPE_CLIENTDataTable) Implements IDonnees.Charger_Type_Client
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -85,7 +80,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Categorie_Client(ByVal Cible As GESTION_COMMERCIALEDataSet.CATEGORIE_CLIENTDataTable) Implements IDonnees.Charger_Categorie_Client
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -98,7 +92,6 @@ Public Class AccesPhysique_Access
     Public Sub Charger_Client(ByVal Cible As GESTION_COMMERCIALEDataSet.CLIENTDataTable) Implements IDonnees.Charger_Client
         Dim MaConnection As New OleDbConnection
         Dim MonAdaptateur As OleDbDataAdapter
-        Dim MonDataSet As New GESTION_COMMERCIALEDataSet
         MonAdaptateur = New OleDbDataAdapter
         Dim MaCommande As New OleDbCommand
         MaConnection.ConnectionString = AccesPhysique_Access.Connexion.ChaineConnexion
@@ -653,9 +646,7 @@ Public Class AccesPhysique_Access
         ''' connection is cached here.
         ''' </summary>
         Public Shared Function ChaineConnexion() As String
-            Dim ChaineConnexionStr As String
-            ChaineConnexionStr = My.Settings.ChaineConnexion
-            Return ChaineConnexionStr
+            Return My.Settings.ChaineConnexion
         End Function
     End Class
 

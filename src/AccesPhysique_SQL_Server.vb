@@ -31,7 +31,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Client(ByVal Cible As GESTION_COMMERCIALEDataSet.CLIENTDataTable) Implements IDonnees.Charger_Client
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
@@ -61,7 +60,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Categorie_Client(ByVal Cible As GESTION_COMMERCIALEDataSet.CATEGORIE_CLIENTDataTable) Implements IDonnees.Charger_Categorie_Client
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
@@ -88,7 +86,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Type_Client(ByVal Cible As GESTION_COMMERCIALEDataSet.TYPE_CLIENTDataTable) Implements IDonnees.Charger_Type_Client
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
@@ -115,7 +112,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.CONTACTDataTable) Implements IDonnees.Charger_Contact
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
@@ -141,7 +137,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Fonction_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.FONCTION_CONTACTDataTable) Implements IDonnees.Charger_Fonction_Contact
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
@@ -167,7 +162,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Genre_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.GENRE_CONTACTDataTable) Implements IDonnees.Charger_Genre_Contact
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
@@ -193,7 +187,6 @@ Public Class AccesPhysique_SQL_Server
     Sub Charger_Type_Contact(ByVal Cible As GESTION_COMMERCIALEDataSet.TYPE_CONTACTDataTable) Implements IDonnees.Charger_Type_Contact
         Dim SQLDb As New SqlConnection()
         Dim SQLDa As SqlDataAdapter
-        Dim SQLDs As New GESTION_COMMERCIALEDataSet
         Dim SQLCmd As SqlCommand
 
         ' Obtenir une connexion au serveur SQL
