@@ -251,7 +251,6 @@ Public Class ucLISTE_CLIENT
             excelworksheet.Cells(1, 1).Font.Bold = True
             excelworksheet.Cells(1, 2).Font.Bold = True
             excelworksheet.Cells(1, 3).Font.Bold = True
-            excelworksheet.Cells(1, 3).Font.Bold = True
             excelworksheet.Cells(1, 4).Font.Bold = True
             excelworksheet.Cells(1, 5).Font.Bold = True
             excelworksheet.Cells(1, 6).Font.Bold = True
