@@ -22,10 +22,10 @@ Public Class MainForm
     Private Sub MainForm_Load(ByVal sender As Object, _
                               ByVal e As System.EventArgs) Handles MyBase.Load
         tsEtatApplication.Text = "Chargement ..."
-        ' The views must be created and added to the panel before initiliser_MainForm, or Etat has
+        ' The views must be created and added to the panel before initialiser_MainForm, or Etat has
         ' nothing to show and the home view stays hidden.
         preparer_uc()
-        initiliser_MainForm()
+        initialiser_MainForm()
         tsEtatApplication.Text = "Prêt"
     End Sub
     Private Sub MainForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -52,7 +52,7 @@ Public Class MainForm
             ' Only OK reloads the title from the settings and returns to the home view. Cancel
             ' leaves the current view as it is.
             If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Me.initiliser_MainForm()
+                Me.initialiser_MainForm()
             Else
                 Exit Sub
             End If
@@ -80,7 +80,7 @@ Public Class MainForm
         Nouveau_Fiche_client()
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        ' This matches the view step in initiliser_MainForm but leaves the window title unchanged.
+        ' This matches the view step in initialiser_MainForm but leaves the window title unchanged.
         sEtat = "oucAccueil" : Etat() : ETatUC("Accueil")
     End Sub
     Private Sub ListeDesClientsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListeDesClientsToolStripMenuItem.Click
@@ -168,7 +168,7 @@ Public Class MainForm
         Me.ToolStripContainer1.ContentPanel.Controls.Add(oucFICHE_CLIENT)
 
     End Sub
-    Public Sub initiliser_MainForm()
+    Public Sub initialiser_MainForm()
 
         Try
 
