@@ -51,9 +51,9 @@ Public Class Composant
 
         Try
             _mAccesdonnees.Charger_Contact(Cible.CONTACT)
-            _mAccesdonnees.Charger_Type_Client(cible.TYPE_CLIENT)
-            _mAccesdonnees.Charger_Categorie_Client(cible.CATEGORIE_CLIENT)
-            _mAccesdonnees.Charger_Client(Cible.Client)
+            _mAccesdonnees.Charger_Type_Client(Cible.TYPE_CLIENT)
+            _mAccesdonnees.Charger_Categorie_Client(Cible.CATEGORIE_CLIENT)
+            _mAccesdonnees.Charger_Client(Cible.CLIENT)
         Catch ex As Exception
             Throw ex
         End Try
@@ -67,15 +67,15 @@ Public Class Composant
         Dim Cible As New GESTION_COMMERCIALEDataSet
 
         Try
-            _mAccesdonnees.Charger_Type_Contact(cible.TYPE_CONTACT)
-            _mAccesdonnees.Charger_Genre_Contact(cible.GENRE_CONTACT)
-            _mAccesdonnees.Charger_Fonction_Contact(cible.FONCTION_CONTACT)
-            _mAccesdonnees.Charger_Contact(cible.CONTACT)
-            _mAccesdonnees.Charger_Client(Cible.Client)
+            _mAccesdonnees.Charger_Type_Contact(Cible.TYPE_CONTACT)
+            _mAccesdonnees.Charger_Genre_Contact(Cible.GENRE_CONTACT)
+            _mAccesdonnees.Charger_Fonction_Contact(Cible.FONCTION_CONTACT)
+            _mAccesdonnees.Charger_Contact(Cible.CONTACT)
+            _mAccesdonnees.Charger_Client(Cible.CLIENT)
         Catch ex As Exception
             Throw ex
         End Try
-        Return cible
+        Return Cible
     End Function
 
     Function Charger_Fiche_type_client() As GESTION_COMMERCIALEDataSet Implements IMetier.Charger_Fiche_type_client
@@ -83,7 +83,7 @@ Public Class Composant
         Dim Cible As New GESTION_COMMERCIALEDataSet
 
         Try
-            _mAccesdonnees.Charger_Type_Client(cible.TYPE_CLIENT)
+            _mAccesdonnees.Charger_Type_Client(Cible.TYPE_CLIENT)
         Catch ex As Exception
             Throw ex
         End Try
@@ -96,11 +96,11 @@ Public Class Composant
         Dim Cible As New GESTION_COMMERCIALEDataSet
 
         Try
-            _mAccesdonnees.Charger_Categorie_Client(cible.CATEGORIE_CLIENT)
+            _mAccesdonnees.Charger_Categorie_Client(Cible.CATEGORIE_CLIENT)
         Catch ex As Exception
             Throw ex
         End Try
-        Return cible
+        Return Cible
 
     End Function
 
@@ -109,11 +109,11 @@ Public Class Composant
         Dim Cible As New GESTION_COMMERCIALEDataSet
 
         Try
-            _mAccesdonnees.Charger_Fonction_Contact(cible.FONCTION_CONTACT)
+            _mAccesdonnees.Charger_Fonction_Contact(Cible.FONCTION_CONTACT)
         Catch ex As Exception
             Throw ex
         End Try
-        Return cible
+        Return Cible
 
     End Function
 
@@ -122,11 +122,11 @@ Public Class Composant
         Dim Cible As New GESTION_COMMERCIALEDataSet
 
         Try
-            _mAccesdonnees.Charger_Genre_Contact(cible.GENRE_CONTACT)
+            _mAccesdonnees.Charger_Genre_Contact(Cible.GENRE_CONTACT)
         Catch ex As Exception
             Throw ex
         End Try
-        Return cible
+        Return Cible
 
     End Function
 
